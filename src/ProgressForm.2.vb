@@ -1,0 +1,89 @@
+Partial Public NotInheritable Class ProgressForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LLabel14 As HyperlinkLabel
+
+    Public Sub ActivateAfterLoad()
+        IsLoaded = True
+        Try
+            If LoadStep <> 0 Then
+                If LoadStep = 1 Then
+                    awv()
+                    GeneralPanel.Visible = True
+                ElseIf LoadStep = 2 Then
+                    awv()
+                    ProxiesPanel.Visible = True
+                ElseIf LoadStep = 3 Then
+                    awv()
+                    AccessProtectionPanel.Visible = True
+                ElseIf LoadStep = 4 Then
+                    awv()
+                    FolderProtectionPanel.Visible = True
+                End If
+                LoadStep = 0
+            End If
+            Tracker.agg(StartupHelper.cke(""), 0)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Public Sub ActivateBeforeHide()
+        IsLoaded = False
+        axo()
+    End Sub
+
+    Private Sub InitializeLayout(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.Hide()
+        Try
+            Me.SetStyle(ControlStyles.OptimizedDoubleBuffer, True)
+            Me.SetStyle(ControlStyles.AllPaintingInWmPaint, True)
+            Me.SetStyle(ControlStyles.ResizeRedraw, True)
+            Me.SetStyle(ControlStyles.UserPaint, True)
+            Me.SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+            Me.UpdateStyles()
+        Catch ex As Exception
+        End Try
+        AppState.dop(AppState.dom)
+        Me.awa(Me)
+        Try
+            avz(False)
+            Picture22.Visible = False
+            FolderProtectionPanel.Visible = False
+            ProxiesPanel.Visible = False
+            AccessProtectionPanel.Visible = False
+            GeneralPanel.Visible = True
+            Options.__n21e77aab7b6f74fbd7150045()
+            Options.zp = he.eee(he.eed)
+            fl.eaf(Options.zp, My.Resources.PlaceholderBitmap, StartupHelper.cke("XMPJO"), Nothing, Nothing, fl.eae)
+            fl.eaf(Options.zp, My.Resources.liststate_alert, StartupHelper.cke("^SZMK"), Nothing, Nothing, fl.eae)
+            fl.eaf(Options.zp, My.Resources.liststate_cross, StartupHelper.cke("\MPLL"), Nothing, Nothing, fl.eae)
+            fl.eaf(Options.zp, My.Resources.liststate_done, StartupHelper.cke("[PQZ"), Nothing, Nothing, fl.eae)
+            Options.zm = True
+            Options.__n425e9f4bd33fe508c4ee905e(StartupHelper.cke(""), 30, HorizontalAlignment.Center)
+            Options.__n425e9f4bd33fe508c4ee905e(StartupHelper.cke("q^RZ"), 140, HorizontalAlignment.Left)
+            Options.__n425e9f4bd33fe508c4ee905e(StartupHelper.cke("vo" & ChrW(31) & "~[[MZLL"), 205, HorizontalAlignment.Left)
+            Options.__n425e9f4bd33fe508c4ee905e(StartupHelper.cke("oPMK"), 50, HorizontalAlignment.Left)
+            Options.__n425e9f4bd33fe508c4ee905e(StartupHelper.cke("mZLOPQLZ"), 170, HorizontalAlignment.Left)
+            Options.__ncc52a47ca4a422c65cb8808f(False)
+            avy()
+            ProxiesPanel.Visible = False
+            Me.Show()
+            axn()
+            axc()
+            Options.__n101ccf69beaea05215777d0c()
+            ApplyTheme()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Public Sub ApplyTheme()
+        If Settings.IsLocked Then
+            bo.dnk(Label23, StartupHelper.cke("zQ^]SZ["), bo.dmq)
+            Label23.ForeColor = FontSets.dme(FontSets.dmb)
+        Else
+            bo.dnk(Label23, StartupHelper.cke("{VL^]SZ["), bo.dmq)
+            Label23.ForeColor = cq.dql(255, 183, 183, 183, cq.dqk)
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,290 @@
+Partial Public NotInheritable Class RatingForm
+    Inherits System.Windows.Forms.Form
+
+#Region "image animation"
+    ''' <summary>
+    ''' Every hover handler assigns all five slots of its row, so the handler that runs last
+    ''' fully decides how the row looks and no image is left over from an earlier handler. The
+    ''' hover-on handlers put star_s_gray2 on all five slots.
+    ''' </summary>
+    Private Sub FirstRowHoverOnOne(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotP1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotP2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotP3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotP4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ' The flag is written only after all five Animating calls have returned. If one of
+        ' them throws, the flag keeps its earlier value.
+        _firstRowLit = True
+    End Sub
+
+    ''' <summary>
+    ''' ApplyScore takes three integers. The click handlers differ only in the values they pass,
+    ''' so the handler wired to a slot decides what is recorded for that slot.
+    ''' </summary>
+    Private Sub FirstRowClickSlotA(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 2, 5)
+    End Sub
+
+    ''' <summary>
+    ''' This hover-off handler puts star_s_over on all five first-row slots.
+    ''' </summary>
+    Private Sub FirstRowHoverOffOne(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotP1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotP2, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotP3, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotP4, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotP5, My.Resources.star_s_over, ButtonStyles.Standard)
+        _firstRowLit = False
+    End Sub
+
+    Private Sub FirstRowHoverOnTwo(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotP1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotP2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotP3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotP4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _firstRowLit = True
+    End Sub
+
+    Private Sub FirstRowClickSlotB(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 3, 1)
+    End Sub
+
+    ''' <summary>
+    ''' Hover-off handler number N shows star_s_over on the first N slots and star_s_gray2 on
+    ''' the other 5 - N. Here N is 1, so A1 uses star_s_over and A2 to A5 use star_s_gray2.
+    ''' </summary>
+    Private Sub SecondRowHoverOffOne(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag02 = False
+    End Sub
+
+    Private Sub SecondRowHoverOnOne(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag02 = True
+    End Sub
+
+    ''' <summary>
+    ''' Across the second-row click handlers the first two arguments stay 1 and 3. The third
+    ''' rises by one per slot, from 2 in SlotA to 5 in SlotD.
+    ''' </summary>
+    Private Sub SecondRowClickSlotA(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 3, 2)
+    End Sub
+
+    ''' <summary>
+    ''' N is 2 here, so A1 and A2 use star_s_over and A3 to A5 use star_s_gray2.
+    ''' </summary>
+    Private Sub SecondRowHoverOffTwo(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag02 = False
+    End Sub
+
+    Private Sub SecondRowHoverOnTwo(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag02 = True
+    End Sub
+
+    Private Sub SecondRowClickSlotB(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 3, 3)
+    End Sub
+
+    ''' <summary>
+    ''' N is 3 here, so A1 to A3 use star_s_over and A4 and A5 use star_s_gray2.
+    ''' </summary>
+    Private Sub SecondRowHoverOffThree(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag02 = False
+    End Sub
+
+    Private Sub SecondRowHoverOnThree(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag02 = True
+    End Sub
+
+    Private Sub SecondRowClickSlotC(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 3, 4)
+    End Sub
+
+    ''' <summary>
+    ''' N is 4 here, so only A5 keeps star_s_gray2.
+    ''' </summary>
+    Private Sub SecondRowHoverOffFour(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag02 = False
+    End Sub
+
+    Private Sub SecondRowHoverOnFour(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag02 = True
+    End Sub
+
+    Private Sub SecondRowClickSlotD(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 3, 5)
+    End Sub
+
+    ''' <summary>
+    ''' N is 5, so the whole row shows star_s_over, the same image set the first-row hover-off
+    ''' handler applies.
+    ''' </summary>
+    Private Sub SecondRowHoverOffFive(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_over, ButtonStyles.Standard)
+        _flag02 = False
+    End Sub
+
+    Private Sub SecondRowHoverOnFive(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag02 = True
+    End Sub
+
+    ''' <summary>
+    ''' The third-row click handlers pass 1 and 4 as the first two arguments. The third runs
+    ''' from 1 in SlotA to 5 in SlotE.
+    ''' </summary>
+    Private Sub ThirdRowClickSlotA(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 4, 1)
+    End Sub
+
+    ''' <summary>
+    ''' The third row follows the same N rule on FfoxSlotO1 to O5, and here N is 1.
+    ''' </summary>
+    Private Sub ThirdRowHoverOffOne(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag03 = False
+    End Sub
+
+    Private Sub ThirdRowHoverOnOne(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag03 = True
+    End Sub
+
+    Private Sub ThirdRowClickSlotB(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 4, 2)
+    End Sub
+
+    ''' <summary>
+    ''' N is 2, so O1 and O2 use star_s_over and O3 to O5 use star_s_gray2.
+    ''' </summary>
+    Private Sub ThirdRowHoverOffTwo(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag03 = False
+    End Sub
+
+    Private Sub ThirdRowHoverOnTwo(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag03 = True
+    End Sub
+
+    Private Sub ThirdRowClickSlotC(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 4, 3)
+    End Sub
+
+    ''' <summary>
+    ''' N is 3, so O1 to O3 use star_s_over and O4 and O5 use star_s_gray2.
+    ''' </summary>
+    Private Sub ThirdRowHoverOffThree(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag03 = False
+    End Sub
+
+    Private Sub ThirdRowHoverOnThree(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag03 = True
+    End Sub
+
+    Private Sub ThirdRowClickSlotD(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 4, 4)
+    End Sub
+
+    ''' <summary>
+    ''' N is 4, so O1 to O4 use star_s_over and O5 uses star_s_gray2.
+    ''' </summary>
+    Private Sub ThirdRowHoverOffFour(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag03 = False
+    End Sub
+
+    Private Sub ThirdRowHoverOnFour(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag03 = True
+    End Sub
+
+    Private Sub ThirdRowClickSlotE(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 4, 5)
+    End Sub
+
+#End Region
+End Class

@@ -1,0 +1,281 @@
+Imports System.Security.Cryptography
+Imports System.DirectoryServices.AccountManagement
+Imports System.Management
+
+Partial Public NotInheritable Class RatingForm
+    Inherits System.Windows.Forms.Form
+
+
+    Private Sub OnFirstGroupPointerEntered(ByVal o As Object, ByVal s As EventArgs)
+        ' DaysTextBox, PhaseTextBox, LevelTextBox and ScoreTextBox take star images just as
+        ' FirstGroupStar1 does, and in this order they make up the first row. The leave handlers
+        ' light them in the same order, so the two lists must stay aligned. Every enter handler
+        ' grays all five, whichever star was entered.
+        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _firstGroupHovered = True
+    End Sub
+
+    Private Sub RefreshFirstGroupRatingA(ByVal o As Object, ByVal s As EventArgs)
+        ' Clicks pass a triple that steps like a counter across the dialog's stars. The last value
+        ' runs 1 to 5 and then carries into the middle one, so this gives (5, 3, 2) and the last
+        ' second-row star gives (6, 1, 1). Inserting or removing a star handler shifts every later
+        ' triple by one step.
+        ApplyScore(5, 3, 2)
+    End Sub
+
+    Private Sub OnFirstGroupPointerLeft(ByVal o As Object, ByVal s As EventArgs)
+        ' A leave handler lights a run of stars from the start of the row with star_s_over and
+        ' grays the rest. The row then keeps showing the last star the pointer left. This one
+        ' lights two.
+        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _firstGroupHovered = False
+    End Sub
+
+    Private Sub OnFirstGroupPointerEnteredB(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _firstGroupHovered = True
+    End Sub
+
+    Private Sub RefreshFirstGroupRatingB(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(5, 3, 3)
+    End Sub
+
+    Private Sub OnFirstGroupPointerLeftB(ByVal o As Object, ByVal s As EventArgs)
+        ' Lights three stars, the first through PhaseTextBox.
+        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _firstGroupHovered = False
+
+    End Sub
+
+    Private Sub OnFirstGroupPointerEnteredC(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _firstGroupHovered = True
+
+    End Sub
+
+    Private Sub RefreshFirstGroupRatingC(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(5, 3, 4)
+    End Sub
+
+    Private Sub OnFirstGroupPointerLeftC(ByVal o As Object, ByVal s As EventArgs)
+        ' Lights four stars and leaves only ScoreTextBox gray.
+        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _firstGroupHovered = False
+
+    End Sub
+
+    Private Sub OnFirstGroupPointerEnteredD(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _firstGroupHovered = True
+    End Sub
+
+    Private Sub RefreshFirstGroupRatingD(ByVal o As Object, ByVal s As EventArgs)
+        ' (5, 3, 5) is the highest last value before the carry into the middle value.
+        ApplyScore(5, 3, 5)
+    End Sub
+
+    Private Sub OnFirstGroupPointerLeftD(ByVal o As Object, ByVal s As EventArgs)
+        ' Lights all five stars of the first row.
+        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
+        _firstGroupHovered = False
+
+    End Sub
+
+    Private Sub OnFirstGroupPointerEnteredE(ByVal o As Object, ByVal s As EventArgs)
+        ' Same as the other first-row enter handlers. The row goes fully gray until the pointer
+        ' leaves a star again.
+        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _firstGroupHovered = True
+    End Sub
+
+    Private Sub RefreshFirstGroupRatingE(ByVal o As Object, ByVal s As EventArgs)
+        ' (5, 4, 1) is the step after (5, 3, 5) from the previous click handler. The second row
+        ' carries on from (5, 4, 2).
+        ApplyScore(5, 4, 1)
+    End Sub
+
+    Private Sub OnSecondGroupPointerLeft(ByVal o As Object, ByVal s As EventArgs)
+        ' Lights only the first star of the second row. The handlers that follow light two, three,
+        ' four and five.
+        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag19 = False
+    End Sub
+
+    Private Sub OnSecondGroupPointerEntered(ByVal o As Object, ByVal s As EventArgs)
+        ' The second-row enter handlers are identical. Each grays all five stars no matter which
+        ' one was entered.
+        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag19 = True
+    End Sub
+
+    Private Sub RefreshSecondGroupRatingA(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(5, 4, 2)
+    End Sub
+
+    Private Sub OnSecondGroupPointerLeftB(ByVal o As Object, ByVal s As EventArgs)
+        ' Lights two stars.
+        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag19 = False
+    End Sub
+
+    Private Sub OnSecondGroupPointerEnteredB(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag19 = True
+    End Sub
+
+    Private Sub RefreshSecondGroupRatingB(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(5, 4, 3)
+    End Sub
+
+    Private Sub OnSecondGroupPointerLeftC(ByVal o As Object, ByVal s As EventArgs)
+        ' Lights three stars.
+        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag19 = False
+    End Sub
+
+    Private Sub OnSecondGroupPointerEnteredC(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag19 = True
+    End Sub
+
+    Private Sub RefreshSecondGroupRatingC(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(5, 4, 4)
+    End Sub
+
+    Private Sub OnSecondGroupPointerLeftD(ByVal o As Object, ByVal s As EventArgs)
+        ' Lights four stars and leaves SecondGroupStar5 gray.
+        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag19 = False
+    End Sub
+
+    Private Sub OnSecondGroupPointerEnteredD(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag19 = True
+    End Sub
+
+    Private Sub RefreshSecondGroupRatingD(ByVal o As Object, ByVal s As EventArgs)
+        ' (5, 4, 5) ends the run for middle value 4. The next click handler carries into the first
+        ' value.
+        ApplyScore(5, 4, 5)
+    End Sub
+
+    Private Sub OnSecondGroupPointerLeftE(ByVal o As Object, ByVal s As EventArgs)
+        ' Lights all five stars of the second row.
+        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_over, ButtonStyles.Standard)
+        _flag19 = False
+    End Sub
+
+    Private Sub OnSecondGroupPointerEnteredE(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag19 = True
+    End Sub
+
+    Private Sub RefreshSecondGroupRatingE(ByVal o As Object, ByVal s As EventArgs)
+        ' The middle value wraps from 4 back to 1 as the first moves from 5 to 6. The third row
+        ' goes on at (6, 1, 2).
+        ApplyScore(6, 1, 1)
+    End Sub
+
+    Private Sub OnThirdGroupPointerLeft(ByVal o As Object, ByVal s As EventArgs)
+        ' In this order these five controls are the third row's stars, lit from TagNameTextBox
+        ' onward.
+        ButtonStyles.SetImage(Me.TagNameTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.GroupTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.TeamTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.AreaTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.LayerTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag24 = False
+    End Sub
+
+    Private Sub OnThirdGroupPointerEntered(ByVal o As Object, ByVal s As EventArgs)
+        ' Grays the whole third row on entry, matching the first two rows.
+        ButtonStyles.SetImage(Me.TagNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.GroupTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.TeamTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.AreaTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.LayerTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        _flag24 = True
+    End Sub
+
+    Private Sub RefreshThirdGroupRating(ByVal o As Object, ByVal s As EventArgs)
+        ' (6, 1, 2) is the step after the second row's final (6, 1, 1).
+        ApplyScore(6, 1, 2)
+    End Sub
+
+End Class
