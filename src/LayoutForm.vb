@@ -341,4 +341,25 @@ Partial Public NotInheritable Class LayoutForm
 
 #End Region
 
+    ''' <summary>
+    ''' Closes the main window, which ends the program.
+    ''' </summary>
+    Public Sub CloseForm()
+        Me.Close()
+    End Sub
+
+    Private Const TopBarInterval As Integer = 10
+
+    ''' <summary>
+    ''' Starts a top-bar animation run in the given phase (1 collapses, 2 expands) from the given
+    ''' step, at the animator's starting interval.
+    ''' </summary>
+    Private Sub ApplyRetry(ByVal phase As Integer, ByVal stepValue As Integer)
+        _animationPhase = phase
+        _animationStep = stepValue
+        _isFading = False
+        IconSets.SetInterval(TopBarAnimator, TopBarInterval, IconSets.Default)
+        TopBarAnimator.Start()
+    End Sub
+
 End Class

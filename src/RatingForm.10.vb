@@ -6,11 +6,11 @@ Partial Public NotInheritable Class RatingForm
     ''' the stars past the new position without a separate reset.
     ''' </summary>
     Private Sub ResetRow1Stars(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(TagNameTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(GroupTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(TeamTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(AreaTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(LayerTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag24 = False
     End Sub
     ''' <summary>
@@ -19,11 +19,11 @@ Partial Public NotInheritable Class RatingForm
     ''' result.
     ''' </summary>
     Private Sub SetRow1Flag(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(TagNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(GroupTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(TeamTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(AreaTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(LayerTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag24 = True
     End Sub
     ''' <summary>
@@ -38,19 +38,19 @@ Partial Public NotInheritable Class RatingForm
     ''' Three-star preview for row 1, with TagName, Group and Team lit.
     ''' </summary>
     Private Sub ResetRow1Partial(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(TagNameTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(GroupTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(TeamTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(AreaTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(LayerTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag24 = False
     End Sub
     Private Sub SetRow1Partial(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(TagNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(GroupTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(TeamTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(AreaTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(LayerTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag24 = True
     End Sub
     Private Sub RateRow1Star4(ByVal o As Object, ByVal s As EventArgs)
@@ -60,19 +60,19 @@ Partial Public NotInheritable Class RatingForm
     ''' Four-star preview for row 1; only Layer stays gray.
     ''' </summary>
     Private Sub ResetRow1Hovered(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(TagNameTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(GroupTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(TeamTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(AreaTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(LayerTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag24 = False
     End Sub
     Private Sub SetRow1Hovered(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(TagNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(GroupTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(TeamTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(AreaTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(LayerTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag24 = True
     End Sub
     Private Sub RateRow1Star5(ByVal o As Object, ByVal s As EventArgs)
@@ -82,19 +82,19 @@ Partial Public NotInheritable Class RatingForm
     ''' Five-star preview for row 1, with every star lit.
     ''' </summary>
     Private Sub ResetRow1Full(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(TagNameTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(GroupTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(TeamTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(AreaTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(LayerTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag24 = False
     End Sub
     Private Sub SetRow1Full(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(TagNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(GroupTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(TeamTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(AreaTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(LayerTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag24 = True
     End Sub
     ''' <summary>
@@ -108,11 +108,11 @@ Partial Public NotInheritable Class RatingForm
     ''' so swapping them between rows would leave the other row's flag unchanged.
     ''' </summary>
     Private Sub ResetRow2Stars(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(HeightTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ColorTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ModelTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(VersionTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(BuildTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag21 = False
     End Sub
     ''' <summary>
@@ -120,11 +120,11 @@ Partial Public NotInheritable Class RatingForm
     ''' showing.
     ''' </summary>
     Private Sub SetRow2Flag(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(HeightTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ColorTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ModelTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(VersionTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(BuildTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag21 = True
     End Sub
     Private Sub RateRow2Star2(ByVal o As Object, ByVal s As EventArgs)
@@ -134,19 +134,19 @@ Partial Public NotInheritable Class RatingForm
     ''' Two-star preview for row 2, with Height and Color lit.
     ''' </summary>
     Private Sub ResetRow2Partial(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(HeightTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ColorTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ModelTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(VersionTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(BuildTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag21 = False
     End Sub
     Private Sub SetRow2Partial(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(HeightTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ColorTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ModelTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(VersionTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(BuildTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag21 = True
     End Sub
     Private Sub RateRow2Star3(ByVal o As Object, ByVal s As EventArgs)
@@ -156,19 +156,19 @@ Partial Public NotInheritable Class RatingForm
     ''' Three-star preview for row 2, with Height, Color and Model lit.
     ''' </summary>
     Private Sub ResetRow2Alt(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(HeightTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ColorTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ModelTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(VersionTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(BuildTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag21 = False
     End Sub
     Private Sub SetRow2Alt(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(HeightTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ColorTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ModelTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(VersionTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(BuildTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag21 = True
     End Sub
     Private Sub RateRow2Star4(ByVal o As Object, ByVal s As EventArgs)
@@ -178,19 +178,19 @@ Partial Public NotInheritable Class RatingForm
     ''' Four-star preview for row 2; only Build stays gray.
     ''' </summary>
     Private Sub ResetRow2Hovered(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(HeightTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ColorTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ModelTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(VersionTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(BuildTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag21 = False
     End Sub
     Private Sub SetRow2Hovered(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(HeightTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ColorTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ModelTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(VersionTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(BuildTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag21 = True
     End Sub
     Private Sub RateRow2Star5(ByVal o As Object, ByVal s As EventArgs)
@@ -200,19 +200,19 @@ Partial Public NotInheritable Class RatingForm
     ''' Five-star preview for row 2, with every star lit.
     ''' </summary>
     Private Sub ResetRow2Full(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(HeightTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ColorTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ModelTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(VersionTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(BuildTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag21 = False
     End Sub
     Private Sub SetRow2Full(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(HeightTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ColorTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(ModelTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(VersionTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(BuildTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag21 = True
     End Sub
     ''' <summary>
@@ -226,22 +226,22 @@ Partial Public NotInheritable Class RatingForm
     ''' rather than either row flag.
     ''' </summary>
     Private Sub ResetRow3Stars(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(RevisionTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(SerialTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(SizeTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(DepthTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(WidthTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarHovered = False
     End Sub
     ''' <summary>
     ''' Gray-out for row 3, which clears Revision through Width and sets _firstStarHovered True.
     ''' </summary>
     Private Sub SetRow3Flag(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(RevisionTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(SerialTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(SizeTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(DepthTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(WidthTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarHovered = True
     End Sub
     Private Sub RateRow3Star2(ByVal o As Object, ByVal s As EventArgs)
@@ -251,11 +251,11 @@ Partial Public NotInheritable Class RatingForm
     ''' Two-star preview for row 3, with Revision and Serial lit and the other three gray.
     ''' </summary>
     Private Sub ResetRow3Partial(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(RevisionTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(SerialTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.SetImage(SizeTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(DepthTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.SetImage(WidthTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarHovered = False
     End Sub
 End Class

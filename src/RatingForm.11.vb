@@ -8,11 +8,11 @@ Partial Public NotInheritable Class RatingForm
     ''' pointer is over it.
     ''' </summary>
     Private Sub FirstStarEnter(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(RevisionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(SerialTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(SizeTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(DepthTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(WidthTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarHovered = True : Return
     End Sub
 
@@ -28,11 +28,11 @@ Partial Public NotInheritable Class RatingForm
     ''' row shows three of five.
     ''' </summary>
     Private Sub FirstStarLeave(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(RevisionTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(SerialTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(SizeTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(DepthTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(WidthTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarHovered = False
     End Sub
 
@@ -43,11 +43,11 @@ Partial Public NotInheritable Class RatingForm
     ''' This greys the whole Revision-to-Width row, the same as FirstStarEnter.
     ''' </summary>
     Private Sub FirstStarEnterMark(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(RevisionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(SerialTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(SizeTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(DepthTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(WidthTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarHovered = True : Return
     End Sub
 
@@ -57,14 +57,14 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     ''' <summary>
-    ''' Leaving shows four of five highlighted, and only WidthTextBox stays grey.
+    ''' Leaving shows four of five highlighted, and only ChromeSlotA5 stays grey.
     ''' </summary>
     Private Sub FirstStarLeaveMark(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(RevisionTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(SerialTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(SizeTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(DepthTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(WidthTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarHovered = False
     End Sub
 
@@ -75,11 +75,11 @@ Partial Public NotInheritable Class RatingForm
     ''' This greys the whole Revision-to-Width row, the same as FirstStarEnter.
     ''' </summary>
     Private Sub FirstStarEnterAlt(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(RevisionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(SerialTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(SizeTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(DepthTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(WidthTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarHovered = True : Return
     End Sub
 
@@ -92,11 +92,11 @@ Partial Public NotInheritable Class RatingForm
     ''' Leaving highlights all five stars of the row.
     ''' </summary>
     Private Sub FirstStarLeaveAlt(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(RevisionTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(SerialTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(SizeTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(DepthTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(WidthTextBox, My.Resources.star_s_over, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_over, ButtonStyles.Normal)
         _firstStarHovered = False
     End Sub
 
@@ -108,11 +108,11 @@ Partial Public NotInheritable Class RatingForm
     ''' Revision-to-Width row and sets _firstStarHovered.
     ''' </summary>
     Private Sub FirstStarEnterBase(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(RevisionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(SerialTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(SizeTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(DepthTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(WidthTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarHovered = True : Return
     End Sub
 
@@ -127,11 +127,11 @@ Partial Public NotInheritable Class RatingForm
     ''' SelectRating4x1.
     ''' </summary>
     Private Sub SecondStarLeave(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(SectionTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(RegionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(RoleTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(OwnerTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(BranchTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag23 = False
     End Sub
 
@@ -144,11 +144,11 @@ Partial Public NotInheritable Class RatingForm
     ''' with _flag23.
     ''' </summary>
     Private Sub SecondStarEnter(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(SectionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(RegionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(RoleTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(OwnerTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(BranchTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag23 = True : Return
     End Sub
 
@@ -161,11 +161,11 @@ Partial Public NotInheritable Class RatingForm
     ''' Leaving shows two of five highlighted.
     ''' </summary>
     Private Sub SecondStarLeaveHover(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(SectionTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(RegionTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(RoleTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(OwnerTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(BranchTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag23 = False
     End Sub
 
@@ -177,11 +177,11 @@ Partial Public NotInheritable Class RatingForm
     ''' This greys the whole Section-to-Branch row, the same as SecondStarEnter.
     ''' </summary>
     Private Sub SecondStarEnterHover(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(SectionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(RegionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(RoleTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(OwnerTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(BranchTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag23 = True : Return
     End Sub
 
@@ -194,11 +194,11 @@ Partial Public NotInheritable Class RatingForm
     ''' Leaving shows three of five highlighted.
     ''' </summary>
     Private Sub SecondStarLeaveOver(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(SectionTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(RegionTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(RoleTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(OwnerTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(BranchTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag23 = False
     End Sub
 
@@ -210,11 +210,11 @@ Partial Public NotInheritable Class RatingForm
     ''' This greys the whole Section-to-Branch row, the same as SecondStarEnter.
     ''' </summary>
     Private Sub SecondStarEnterOver(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(SectionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(RegionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(RoleTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(OwnerTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(BranchTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag23 = True : Return
     End Sub
 
@@ -224,14 +224,14 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     ''' <summary>
-    ''' Leaving shows four of five highlighted, and only BranchTextBox stays grey.
+    ''' Leaving shows four of five highlighted, and only ChromeSlotO5 stays grey.
     ''' </summary>
     Private Sub SecondStarLeaveHighlight(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(SectionTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(RegionTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(RoleTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(OwnerTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(BranchTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag23 = False
     End Sub
 
@@ -243,11 +243,11 @@ Partial Public NotInheritable Class RatingForm
     ''' This greys the whole Section-to-Branch row, the same as SecondStarEnter.
     ''' </summary>
     Private Sub SecondStarEnterHighlight(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(SectionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(RegionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(RoleTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(OwnerTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(BranchTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag23 = True : Return
     End Sub
 
@@ -260,11 +260,11 @@ Partial Public NotInheritable Class RatingForm
     ''' Leaving highlights all five stars of the Section-to-Branch row.
     ''' </summary>
     Private Sub SecondStarLeaveFocus(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(SectionTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(RegionTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(RoleTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(OwnerTextBox, My.Resources.star_s_over, ButtonStyles.djn)
-        Call ButtonStyles.djt(BranchTextBox, My.Resources.star_s_over, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag23 = False
     End Sub
 
@@ -276,11 +276,11 @@ Partial Public NotInheritable Class RatingForm
     ''' This greys the whole Section-to-Branch row, the same as SecondStarEnter.
     ''' </summary>
     Private Sub SecondStarEnterFocus(ByVal o As Object, ByVal s As EventArgs)
-        Call ButtonStyles.djt(SectionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(RegionTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(RoleTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(OwnerTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
-        Call ButtonStyles.djt(BranchTextBox, My.Resources.star_s_gray2, ButtonStyles.djn)
+        Call ButtonStyles.SetImage(ChromeSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag23 = True : Return
     End Sub
 

@@ -15,85 +15,85 @@ Partial Public NotInheritable Class RatingForm
                 ' Every star in an enabled row is set on every call, so calling again with
                 ' unchanged scores gives the same images. The order from star 5 down to star 1 has
                 ' no effect, because each star depends only on the score.
-                ButtonStyles.SetImage(Rating1Star5, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotT5, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating1Star5, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter20 > 3 Then
-                ButtonStyles.SetImage(Rating1Star4, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating1Star4, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter20 > 2 Then
-                ButtonStyles.SetImage(Rating1Star3, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating1Star3, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter20 > 1 Then
-                ButtonStyles.SetImage(Rating1Star2, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating1Star2, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter20 > 0 Then
-                ButtonStyles.SetImage(Rating1Star1, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating1Star1, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
         End If
         ' Row two is gated by _flag13 and reads _counter16.
         If _flag13 Then
             If _counter16 > 4 Then
-                ButtonStyles.SetImage(Rating2Star5, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotP5, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating2Star5, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter16 > 3 Then
-                ButtonStyles.SetImage(Rating2Star4, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating2Star4, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter16 > 2 Then
-                ButtonStyles.SetImage(Rating2Star3, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating2Star3, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter16 > 1 Then
-                ButtonStyles.SetImage(Rating2Star2, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating2Star2, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter16 > 0 Then
-                ButtonStyles.SetImage(Rating2Star1, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating2Star1, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
         End If
         ' Row three is gated by _flag14 and reads _counter17.
         If _flag14 Then
             If _counter17 > 4 Then
-                ButtonStyles.SetImage(Rating3Star5, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotA5, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating3Star5, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter17 > 3 Then
-                ButtonStyles.SetImage(Rating3Star4, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating3Star4, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter17 > 2 Then
-                ButtonStyles.SetImage(Rating3Star3, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating3Star3, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter17 > 1 Then
-                ButtonStyles.SetImage(Rating3Star2, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating3Star2, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter17 > 0 Then
-                ButtonStyles.SetImage(Rating3Star1, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.SetImage(Rating3Star1, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                ButtonStyles.SetImage(TorchSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
         End If
         ' Row four is gated by _flag15 and reads one of two counters, chosen on the next line.
@@ -104,57 +104,57 @@ Partial Public NotInheritable Class RatingForm
             ' sides, which does no harm here because both are plain comparisons.
             If _counter19 > 0 And _counter18 = 0 Then
                 If _counter19 > 4 Then
-                    ButtonStyles.SetImage(Rating4Star5, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO5, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.SetImage(Rating4Star5, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _counter19 > 3 Then
-                    ButtonStyles.SetImage(Rating4Star4, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.SetImage(Rating4Star4, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _counter19 > 2 Then
-                    ButtonStyles.SetImage(Rating4Star3, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.SetImage(Rating4Star3, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _counter19 > 1 Then
-                    ButtonStyles.SetImage(Rating4Star2, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.SetImage(Rating4Star2, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _counter19 > 0 Then
-                    ButtonStyles.SetImage(Rating4Star1, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.SetImage(Rating4Star1, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
             Else
                 ' Both branches use the same thresholds and differ only in which counter they
                 ' read.
                 If _counter18 > 4 Then
-                    ButtonStyles.SetImage(Rating4Star5, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO5, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.SetImage(Rating4Star5, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _counter18 > 3 Then
-                    ButtonStyles.SetImage(Rating4Star4, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.SetImage(Rating4Star4, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _counter18 > 2 Then
-                    ButtonStyles.SetImage(Rating4Star3, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.SetImage(Rating4Star3, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _counter18 > 1 Then
-                    ButtonStyles.SetImage(Rating4Star2, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.SetImage(Rating4Star2, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _counter18 > 0 Then
-                    ButtonStyles.SetImage(Rating4Star1, My.Resources.star_s_over, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.SetImage(Rating4Star1, My.Resources.star_s_gray2, ButtonStyles.DefaultStyle)
+                    ButtonStyles.SetImage(TorchSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
             End If
         End If

@@ -5,140 +5,283 @@ Partial Public NotInheritable Class RatingForm
 
         If _flag20 Then
             If _contactRatingLevel > 4 Then
-                ButtonStyles.ApplyImage(ContactStar5, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotT5, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(ContactStar5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _contactRatingLevel > 3 Then
-                ButtonStyles.ApplyImage(ContactStar4, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(ContactStar4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _contactRatingLevel > 2 Then
-                ButtonStyles.ApplyImage(ContactStar3, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(ContactStar3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _contactRatingLevel > 1 Then
-                ButtonStyles.ApplyImage(ContactStar2, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(ContactStar2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _contactRatingLevel > 0 Then
-                ButtonStyles.ApplyImage(ContactStar1, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(ContactStar1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
         End If
 
         If _flag17 Then
             If _counter21 > 4 Then
-                ButtonStyles.ApplyImage(RankStar5, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotP5, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(RankStar5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter21 > 3 Then
-                ButtonStyles.ApplyImage(HoursTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(HoursTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter21 > 2 Then
-                ButtonStyles.ApplyImage(ShiftTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(ShiftTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter21 > 1 Then
-                ButtonStyles.ApplyImage(StageTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(StageTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter21 > 0 Then
-                ButtonStyles.ApplyImage(RankTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(RankTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
         End If
 
         If _firstGroupHovered Then
             If _counter22 > 4 Then
-                ButtonStyles.ApplyImage(ScoreTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotA5, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter22 > 3 Then
-                ButtonStyles.ApplyImage(LevelTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter22 > 2 Then
-                ButtonStyles.ApplyImage(PhaseTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(PhaseTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter22 > 1 Then
-                ButtonStyles.ApplyImage(DaysTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(DaysTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
             If _counter22 > 0 Then
-                ButtonStyles.ApplyImage(LevelStar1, My.Resources.star_s_over, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
             Else
-                ButtonStyles.ApplyImage(LevelStar1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                ButtonStyles.SetImage(MaxthonSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
             End If
         End If
 
         If _flag19 Then
             If _counter24 > 0 And _buyRatingLevel = 0 Then
                 If _counter24 > 4 Then
-                    ButtonStyles.ApplyImage(BuyStar5, My.Resources.star_s_over, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO5, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.ApplyImage(BuyStar5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _counter24 > 3 Then
-                    ButtonStyles.ApplyImage(BuyStar4, My.Resources.star_s_over, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.ApplyImage(BuyStar4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _counter24 > 2 Then
-                    ButtonStyles.ApplyImage(BuyStar3, My.Resources.star_s_over, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.ApplyImage(BuyStar3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _counter24 > 1 Then
-                    ButtonStyles.ApplyImage(BuyStar2, My.Resources.star_s_over, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.ApplyImage(BuyStar2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _counter24 > 0 Then
-                    ButtonStyles.ApplyImage(BuyStar1, My.Resources.star_s_over, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.ApplyImage(BuyStar1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
             Else
                 If _buyRatingLevel > 4 Then
-                    ButtonStyles.ApplyImage(BuyStar5, My.Resources.star_s_over, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO5, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.ApplyImage(BuyStar5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _buyRatingLevel > 3 Then
-                    ButtonStyles.ApplyImage(BuyStar4, My.Resources.star_s_over, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.ApplyImage(BuyStar4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _buyRatingLevel > 2 Then
-                    ButtonStyles.ApplyImage(BuyStar3, My.Resources.star_s_over, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.ApplyImage(BuyStar3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _buyRatingLevel > 1 Then
-                    ButtonStyles.ApplyImage(BuyStar2, My.Resources.star_s_over, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.ApplyImage(BuyStar2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
                 If _buyRatingLevel > 0 Then
-                    ButtonStyles.ApplyImage(BuyStar1, My.Resources.star_s_over, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
                 Else
-                    ButtonStyles.ApplyImage(BuyStar1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                    ButtonStyles.SetImage(MaxthonSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub UpdateStarImages3()
+
+        If _flag24 Then
+            If _categoryOneScore > 4 Then
+                ButtonStyles.SetImage(ChromeSlotT5, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+            If _categoryOneScore > 3 Then
+                ButtonStyles.SetImage(ChromeSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+            If _categoryOneScore > 2 Then
+                ButtonStyles.SetImage(ChromeSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+            If _categoryOneScore > 1 Then
+                ButtonStyles.SetImage(ChromeSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+            If _categoryOneScore > 0 Then
+                ButtonStyles.SetImage(ChromeSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+        End If
+
+        If _flag21 Then
+            If _categoryTwoScore > 4 Then
+                ButtonStyles.SetImage(ChromeSlotP5, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+            If _categoryTwoScore > 3 Then
+                ButtonStyles.SetImage(ChromeSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+            If _categoryTwoScore > 2 Then
+                ButtonStyles.SetImage(ChromeSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+            If _categoryTwoScore > 1 Then
+                ButtonStyles.SetImage(ChromeSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+            If _categoryTwoScore > 0 Then
+                ButtonStyles.SetImage(ChromeSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+        End If
+
+        If _firstStarHovered Then
+            If _bonusRating > 4 Then
+                ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+            If _bonusRating > 3 Then
+                ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+            If _bonusRating > 2 Then
+                ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+            If _bonusRating > 1 Then
+                ButtonStyles.SetImage(ChromeSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+            If _bonusRating > 0 Then
+                ButtonStyles.SetImage(ChromeSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+            Else
+                ButtonStyles.SetImage(ChromeSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+            End If
+        End If
+
+        If _flag23 Then
+            If _counter29 > 0 And _categoryFourScore = 0 Then
+                If _counter29 > 4 Then
+                    ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_over, ButtonStyles.Normal)
+                Else
+                    ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                End If
+                If _counter29 > 3 Then
+                    ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
+                Else
+                    ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                End If
+                If _counter29 > 2 Then
+                    ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+                Else
+                    ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                End If
+                If _counter29 > 1 Then
+                    ButtonStyles.SetImage(ChromeSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+                Else
+                    ButtonStyles.SetImage(ChromeSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                End If
+                If _counter29 > 0 Then
+                    ButtonStyles.SetImage(ChromeSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+                Else
+                    ButtonStyles.SetImage(ChromeSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                End If
+            Else
+                If _categoryFourScore > 4 Then
+                    ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_over, ButtonStyles.Normal)
+                Else
+                    ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                End If
+                If _categoryFourScore > 3 Then
+                    ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
+                Else
+                    ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                End If
+                If _categoryFourScore > 2 Then
+                    ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+                Else
+                    ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                End If
+                If _categoryFourScore > 1 Then
+                    ButtonStyles.SetImage(ChromeSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+                Else
+                    ButtonStyles.SetImage(ChromeSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+                End If
+                If _categoryFourScore > 0 Then
+                    ButtonStyles.SetImage(ChromeSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+                Else
+                    ButtonStyles.SetImage(ChromeSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
                 End If
             End If
         End If

@@ -10,11 +10,11 @@ Partial Public NotInheritable Class RatingForm
     Private Sub Row2HoverOnA(o As Object, s As EventArgs)
         ' Draws every star in the row with star_s_gray2, whatever score or highlight the row
         ' showed.
-        ButtonStyles.ApplyStar(CategoryTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(CommentTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(StatusTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriceTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TaxTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag05 = True
     End Sub
 
@@ -29,15 +29,15 @@ Partial Public NotInheritable Class RatingForm
 
     ''' <summary>
     ''' Lights the first three stars of the row with star_s_over and leaves the last two gray.
-    ''' The lit stars always run left to right from CategoryTextBox, so each off handler here
+    ''' The lit stars always run left to right from OperaSlotP1, so each off handler here
     ''' shows a count.
     ''' </summary>
     Private Sub Row2HoverOffA(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(CategoryTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(CommentTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(StatusTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriceTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TaxTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ' Cleared after the redraw, so the flag changes only once the images match the new
         ' state.
         _flag05 = False
@@ -48,11 +48,11 @@ Partial Public NotInheritable Class RatingForm
     ''' the row ends with five gray stars.
     ''' </summary>
     Private Sub Row2HoverOnB(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(CategoryTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(CommentTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(StatusTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriceTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TaxTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag05 = True
     End Sub
 
@@ -61,23 +61,23 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     ''' <summary>
-    ''' Four stars lit: Category through Price get star_s_over, only TaxTextBox stays gray.
+    ''' Four stars lit: Category through Price get star_s_over, only OperaSlotP5 stays gray.
     ''' </summary>
     Private Sub Row2HoverOffB(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(CategoryTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(CommentTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(StatusTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriceTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TaxTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag05 = False
     End Sub
 
     Private Sub Row2HoverOnC(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(CategoryTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(CommentTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(StatusTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriceTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TaxTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag05 = True
     End Sub
 
@@ -89,11 +89,11 @@ Partial Public NotInheritable Class RatingForm
     ''' All five stars of the second row are lit.
     ''' </summary>
     Private Sub Row2HoverOffC(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(CategoryTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(CommentTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(StatusTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriceTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TaxTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag05 = False
     End Sub
 
@@ -102,11 +102,11 @@ Partial Public NotInheritable Class RatingForm
     ''' the row will look different depending on which star raised the event.
     ''' </summary>
     Private Sub Row2HoverOnD(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(CategoryTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(CommentTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(StatusTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriceTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TaxTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag05 = True
     End Sub
 
@@ -119,14 +119,14 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     ''' <summary>
-    ''' One star lit: only DiscountTextBox gets star_s_over; Quantity through Tag stay gray.
+    ''' One star lit: only OperaSlotA1 gets star_s_over; Quantity through Tag stay gray.
     ''' </summary>
     Private Sub Row3HoverOffA(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(DiscountTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(QuantityTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriorityTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(KeywordTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TagTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag06 = False
     End Sub
 
@@ -135,11 +135,11 @@ Partial Public NotInheritable Class RatingForm
     ''' final images.
     ''' </summary>
     Private Sub Row3HoverOnA(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(DiscountTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(QuantityTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriorityTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(KeywordTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TagTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag06 = True
     End Sub
 
@@ -151,20 +151,20 @@ Partial Public NotInheritable Class RatingForm
     ''' Two stars lit (Discount, Quantity), three gray.
     ''' </summary>
     Private Sub Row3HoverOffB(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(DiscountTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(QuantityTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriorityTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(KeywordTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TagTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag06 = False
     End Sub
 
     Private Sub Row3HoverOnB(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(DiscountTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(QuantityTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriorityTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(KeywordTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TagTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag06 = True
     End Sub
 
@@ -176,20 +176,20 @@ Partial Public NotInheritable Class RatingForm
     ''' Three stars lit (Discount, Quantity, Priority), Keyword and Tag gray.
     ''' </summary>
     Private Sub Row3HoverOffC(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(DiscountTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(QuantityTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriorityTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(KeywordTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TagTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag06 = False
     End Sub
 
     Private Sub Row3HoverOnC(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(DiscountTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(QuantityTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriorityTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(KeywordTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TagTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag06 = True
     End Sub
 
@@ -198,23 +198,23 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     ''' <summary>
-    ''' Four stars lit; TagTextBox is the only gray one.
+    ''' Four stars lit; OperaSlotA5 is the only gray one.
     ''' </summary>
     Private Sub Row3HoverOffD(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(DiscountTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(QuantityTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriorityTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(KeywordTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TagTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag06 = False
     End Sub
 
     Private Sub Row3HoverOnD(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(DiscountTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(QuantityTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriorityTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(KeywordTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TagTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag06 = True
     End Sub
 
@@ -226,20 +226,20 @@ Partial Public NotInheritable Class RatingForm
     ''' All five third-row stars lit.
     ''' </summary>
     Private Sub Row3HoverOffE(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(DiscountTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(QuantityTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriorityTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(KeywordTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TagTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag06 = False
     End Sub
 
     Private Sub Row3HoverOnE(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(DiscountTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(QuantityTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PriorityTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(KeywordTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TagTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag06 = True
     End Sub
 
@@ -252,14 +252,14 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     ''' <summary>
-    ''' One star lit: CarrierTextBox only, the other four gray.
+    ''' One star lit: OperaSlotO1 only, the other four gray.
     ''' </summary>
     Private Sub Row4HoverOffA(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(CarrierTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(ShipmentTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(InvoiceTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PaymentTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TotalTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ' Uses a differently named flag from the other rows, but the same rule: False after a
         ' lit-prefix redraw.
         _firstStarActive2 = False
@@ -269,11 +269,11 @@ Partial Public NotInheritable Class RatingForm
     ''' Five gray stars for the fourth row; sets its flag True after the redraw.
     ''' </summary>
     Private Sub Row4HoverOnA(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(CarrierTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(ShipmentTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(InvoiceTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PaymentTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TotalTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive2 = True
     End Sub
 
@@ -285,20 +285,20 @@ Partial Public NotInheritable Class RatingForm
     ''' Two stars lit (Carrier, Shipment), three gray.
     ''' </summary>
     Private Sub Row4HoverOffB(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(CarrierTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(ShipmentTextBox, My.Resources.star_s_over, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(InvoiceTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PaymentTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TotalTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive2 = False
     End Sub
 
     Private Sub Row4HoverOnB(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStar(CarrierTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(ShipmentTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(InvoiceTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(PaymentTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
-        ButtonStyles.ApplyStar(TotalTextBox, My.Resources.star_s_gray2, ButtonStyles.StarStyle)
+        ButtonStyles.SetImage(OperaSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive2 = True
     End Sub
 

@@ -9,11 +9,11 @@ Partial NotInheritable Class RatingForm
     Private Sub OnStar1Leave(ByVal o As Object, ByVal s As System.EventArgs)
         ' The number of star_s_over images left after leaving is fixed per star and is not taken
         ' from any recorded score. For example, star 1 leaves three, star 2 four and star 3 five.
-        ButtonStyles.ApplyImage(Me.CarrierTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ShipmentTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.InvoiceTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.PaymentTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.TotalTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive2 = False
     End Sub
 
@@ -23,11 +23,11 @@ Partial NotInheritable Class RatingForm
     ''' arguments.
     ''' </summary>
     Private Sub OnStar1Enter(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.CarrierTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ShipmentTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.InvoiceTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.PaymentTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.TotalTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive2 = True
     End Sub
 
@@ -43,24 +43,24 @@ Partial NotInheritable Class RatingForm
     End Sub
 
     ''' <summary>
-    ''' Star 2 differs from star 1 only in PaymentTextBox, which stays star_s_over here, giving four
+    ''' Star 2 differs from star 1 only in OperaSlotO4, which stays star_s_over here, giving four
     ''' lit images instead of three.
     ''' </summary>
     Private Sub OnStar2Leave(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.CarrierTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ShipmentTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.InvoiceTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.PaymentTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.TotalTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive2 = False
     End Sub
 
     Private Sub OnStar2Enter(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.CarrierTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ShipmentTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.InvoiceTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.PaymentTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.TotalTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive2 = True
     End Sub
 
@@ -72,20 +72,20 @@ Partial NotInheritable Class RatingForm
     ''' Star 3 is the last star of the first group and leaves all five images star_s_over.
     ''' </summary>
     Private Sub OnStar3Leave(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.CarrierTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ShipmentTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.InvoiceTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.PaymentTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.TotalTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO5, My.Resources.star_s_over, ButtonStyles.Normal)
         _firstStarActive2 = False
     End Sub
 
     Private Sub OnStar3Enter(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.CarrierTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ShipmentTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.InvoiceTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.PaymentTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.TotalTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.OperaSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive2 = True
     End Sub
 
@@ -97,24 +97,24 @@ Partial NotInheritable Class RatingForm
     End Sub
 
     ''' <summary>
-    ''' Star 4 opens the second group, and its Leave keeps only UserNameTextBox at star_s_over.
+    ''' Star 4 opens the second group, and its Leave keeps only IeSlotT1 at star_s_over.
     ''' Stars 5 to 8 each add one more lit image, up to five.
     ''' </summary>
     Private Sub OnStar4Leave(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.UserNameTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ConfirmPasswordTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.DepartmentTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.WebsiteTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ReferenceTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag12 = False
     End Sub
 
     Private Sub OnStar4Enter(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.UserNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ConfirmPasswordTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.DepartmentTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.WebsiteTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ReferenceTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag12 = True
     End Sub
 
@@ -123,20 +123,20 @@ Partial NotInheritable Class RatingForm
     End Sub
 
     Private Sub OnStar5Leave(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.UserNameTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ConfirmPasswordTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.DepartmentTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.WebsiteTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ReferenceTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag12 = False
     End Sub
 
     Private Sub OnStar5Enter(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.UserNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ConfirmPasswordTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.DepartmentTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.WebsiteTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ReferenceTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag12 = True
     End Sub
 
@@ -145,20 +145,20 @@ Partial NotInheritable Class RatingForm
     End Sub
 
     Private Sub OnStar6Leave(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.UserNameTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ConfirmPasswordTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.DepartmentTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.WebsiteTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ReferenceTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag12 = False
     End Sub
 
     Private Sub OnStar6Enter(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.UserNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ConfirmPasswordTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.DepartmentTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.WebsiteTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ReferenceTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag12 = True
     End Sub
 
@@ -167,20 +167,20 @@ Partial NotInheritable Class RatingForm
     End Sub
 
     Private Sub OnStar7Leave(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.UserNameTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ConfirmPasswordTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.DepartmentTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.WebsiteTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ReferenceTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag12 = False
     End Sub
 
     Private Sub OnStar7Enter(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.UserNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ConfirmPasswordTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.DepartmentTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.WebsiteTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ReferenceTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag12 = True
     End Sub
 
@@ -189,20 +189,20 @@ Partial NotInheritable Class RatingForm
     End Sub
 
     Private Sub OnStar8Leave(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.UserNameTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ConfirmPasswordTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.DepartmentTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.WebsiteTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ReferenceTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag12 = False
     End Sub
 
     Private Sub OnStar8Enter(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.UserNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ConfirmPasswordTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.DepartmentTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.WebsiteTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ReferenceTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag12 = True
     End Sub
 
@@ -218,20 +218,20 @@ Partial NotInheritable Class RatingForm
     ''' three images lit.
     ''' </summary>
     Private Sub OnStar9Leave(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.PhoneTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.CityTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ZipTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.NotesTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.LastNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag09 = False
     End Sub
 
     Private Sub OnStar9Enter(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.PhoneTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.CityTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ZipTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.NotesTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.LastNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag09 = True
     End Sub
 
@@ -240,20 +240,20 @@ Partial NotInheritable Class RatingForm
     End Sub
 
     Private Sub OnStar10Leave(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.PhoneTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.CityTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ZipTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.NotesTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.LastNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag09 = False
     End Sub
 
     Private Sub OnStar10Enter(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.PhoneTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.CityTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ZipTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.NotesTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.LastNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag09 = True
     End Sub
 
@@ -266,11 +266,11 @@ Partial NotInheritable Class RatingForm
     ''' third group in this class.
     ''' </summary>
     Private Sub OnStar11Leave(ByVal o As Object, ByVal s As System.EventArgs)
-        ButtonStyles.ApplyImage(Me.PhoneTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.CityTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.ZipTextBox, My.Resources.star_s_over, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.NotesTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        ButtonStyles.ApplyImage(Me.LastNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.IeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag09 = False
     End Sub
 End Class

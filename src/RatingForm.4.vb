@@ -12,11 +12,11 @@ Partial Public NotInheritable Class RatingForm
         ' Entering any star paints all five of the row's stars with star_s_gray2. Every handler
         ' rewrites the whole row, so the row's look depends only on which handler ran last, never
         ' on earlier state.
-        ButtonStyles.Opt_OverImage(PhoneTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CityTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(ZipTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(NotesTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(LastNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag09 = True
 
     End Sub
@@ -35,23 +35,23 @@ Partial Public NotInheritable Class RatingForm
         ' star_s_gray2, where N is that star's score. The five controls keep the same order in
         ' every handler of the row, so that order is the star order. Reordering the calls in one
         ' handler shifts which stars light. Here N is 4, matching the score from OnRow2Star4Click,
-        ' so only LastNameTextBox stays gray.
-        ButtonStyles.Opt_OverImage(PhoneTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CityTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(ZipTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(NotesTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(LastNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ' so only IeSlotP5 stays gray.
+        ButtonStyles.SetImage(IeSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag09 = False
 
     End Sub
 
     Private Sub OnRow2SecondEnter(ByVal o As Object, ByVal s As EventArgs)
 
-        ButtonStyles.Opt_OverImage(PhoneTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CityTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(ZipTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(NotesTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(LastNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag09 = True
 
     End Sub
@@ -66,22 +66,22 @@ Partial Public NotInheritable Class RatingForm
 
         ' N is 5 here, so all five controls get star_s_over, matching the score of 5 from
         ' OnRow2Star5Click.
-        ButtonStyles.Opt_OverImage(PhoneTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CityTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(ZipTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(NotesTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(LastNameTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag09 = False
 
     End Sub
 
     Private Sub OnRow2ThirdEnter(ByVal o As Object, ByVal s As EventArgs)
 
-        ButtonStyles.Opt_OverImage(PhoneTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CityTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(ZipTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(NotesTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(LastNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag09 = True
 
     End Sub
@@ -97,13 +97,13 @@ Partial Public NotInheritable Class RatingForm
 
     Private Sub OnRow3PrimaryLeave(ByVal o As Object, ByVal s As EventArgs)
 
-        ' Row 3 has its own five controls, from FirstNameTextBox as star 1 to AddressTextBox as
+        ' Row 3 has its own five controls, from IeSlotA1 as star 1 to IeSlotA5 as
         ' star 5. Leaving the first star lights one and leaves four gray.
-        ButtonStyles.Opt_OverImage(FirstNameTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CountryTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(StreetTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(EmailTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(AddressTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag10 = False
 
     End Sub
@@ -112,11 +112,11 @@ Partial Public NotInheritable Class RatingForm
 
         ' The row 3 Enter handlers repaint the same way as row 2, but record the hover in _flag10,
         ' not _flag09.
-        ButtonStyles.Opt_OverImage(FirstNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CountryTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(StreetTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(EmailTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(AddressTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag10 = True
 
     End Sub
@@ -129,23 +129,23 @@ Partial Public NotInheritable Class RatingForm
 
     Private Sub OnRow3SecondLeave(ByVal o As Object, ByVal s As EventArgs)
 
-        ' With N = 2, FirstNameTextBox and CountryTextBox light and the other three stay gray.
-        ButtonStyles.Opt_OverImage(FirstNameTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CountryTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(StreetTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(EmailTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(AddressTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ' With N = 2, IeSlotA1 and IeSlotA2 light and the other three stay gray.
+        ButtonStyles.SetImage(IeSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag10 = False
 
     End Sub
 
     Private Sub OnRow3SecondEnter(ByVal o As Object, ByVal s As EventArgs)
 
-        ButtonStyles.Opt_OverImage(FirstNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CountryTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(StreetTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(EmailTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(AddressTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag10 = True
 
     End Sub
@@ -160,22 +160,22 @@ Partial Public NotInheritable Class RatingForm
 
         ' With N = 3, FirstName, Country and Street light, and Email and Address stay gray. This
         ' matches the score of 3 passed by OnRow3Star3Click.
-        ButtonStyles.Opt_OverImage(FirstNameTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CountryTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(StreetTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(EmailTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(AddressTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag10 = False
 
     End Sub
 
     Private Sub OnRow3ThirdEnter(ByVal o As Object, ByVal s As EventArgs)
 
-        ButtonStyles.Opt_OverImage(FirstNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CountryTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(StreetTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(EmailTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(AddressTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag10 = True
 
     End Sub
@@ -188,23 +188,23 @@ Partial Public NotInheritable Class RatingForm
 
     Private Sub OnRow3FourthLeave(ByVal o As Object, ByVal s As EventArgs)
 
-        ' With N = 4, only AddressTextBox stays gray.
-        ButtonStyles.Opt_OverImage(FirstNameTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CountryTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(StreetTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(EmailTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(AddressTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ' With N = 4, only IeSlotA5 stays gray.
+        ButtonStyles.SetImage(IeSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag10 = False
 
     End Sub
 
     Private Sub OnRow3FourthEnter(ByVal o As Object, ByVal s As EventArgs)
 
-        ButtonStyles.Opt_OverImage(FirstNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CountryTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(StreetTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(EmailTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(AddressTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag10 = True
 
     End Sub
@@ -218,22 +218,22 @@ Partial Public NotInheritable Class RatingForm
     Private Sub OnRow3FifthLeave(ByVal o As Object, ByVal s As EventArgs)
 
         ' With N = 5, every control in the row lights.
-        ButtonStyles.Opt_OverImage(FirstNameTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CountryTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(StreetTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(EmailTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(AddressTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag10 = False
 
     End Sub
 
     Private Sub OnRow3FifthEnter(ByVal o As Object, ByVal s As EventArgs)
 
-        ButtonStyles.Opt_OverImage(FirstNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CountryTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(StreetTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(EmailTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(AddressTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag10 = True
 
     End Sub
@@ -249,13 +249,13 @@ Partial Public NotInheritable Class RatingForm
 
     Private Sub OnRow4PrimaryLeave(ByVal o As Object, ByVal s As EventArgs)
 
-        ' Row 4 runs from FaxTextBox as star 1 to MiddleNameTextBox as star 5. Leaving the first
-        ' star lights FaxTextBox alone.
-        ButtonStyles.Opt_OverImage(FaxTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(JobTitleTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CompanyTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(PasswordTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(MiddleNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ' Row 4 runs from IeSlotO1 as star 1 to IeSlotO5 as star 5. Leaving the first
+        ' star lights IeSlotO1 alone.
+        ButtonStyles.SetImage(IeSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ' Row 4 hover state is recorded here rather than in a _flag field, so any reader of
         ' _firstGroupLocked is seeing row 4 activity.
         _firstGroupLocked = False
@@ -264,11 +264,11 @@ Partial Public NotInheritable Class RatingForm
 
     Private Sub OnRow4PrimaryEnter(ByVal o As Object, ByVal s As EventArgs)
 
-        ButtonStyles.Opt_OverImage(FaxTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(JobTitleTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CompanyTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(PasswordTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(MiddleNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstGroupLocked = True
 
     End Sub
@@ -281,23 +281,23 @@ Partial Public NotInheritable Class RatingForm
 
     Private Sub OnRow4SecondLeave(ByVal o As Object, ByVal s As EventArgs)
 
-        ' With N = 2, FaxTextBox and JobTitleTextBox light.
-        ButtonStyles.Opt_OverImage(FaxTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(JobTitleTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CompanyTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(PasswordTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(MiddleNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ' With N = 2, IeSlotO1 and IeSlotO2 light.
+        ButtonStyles.SetImage(IeSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstGroupLocked = False
 
     End Sub
 
     Private Sub OnRow4SecondEnter(ByVal o As Object, ByVal s As EventArgs)
 
-        ButtonStyles.Opt_OverImage(FaxTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(JobTitleTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CompanyTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(PasswordTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(MiddleNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstGroupLocked = True
 
     End Sub
@@ -312,22 +312,22 @@ Partial Public NotInheritable Class RatingForm
 
         ' With N = 3, Fax, JobTitle and Company light, and Password and MiddleName stay gray. This
         ' matches the score of 3 from OnRow4Star3Click.
-        ButtonStyles.Opt_OverImage(FaxTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(JobTitleTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CompanyTextBox, My.Resources.star_s_over, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(PasswordTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(MiddleNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstGroupLocked = False
 
     End Sub
 
     Private Sub OnRow4ThirdEnter(ByVal o As Object, ByVal s As EventArgs)
 
-        ButtonStyles.Opt_OverImage(FaxTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(JobTitleTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(CompanyTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(PasswordTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
-        ButtonStyles.Opt_OverImage(MiddleNameTextBox, My.Resources.star_s_gray2, ButtonStyles.WithoutBuffer)
+        ButtonStyles.SetImage(IeSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstGroupLocked = True
 
     End Sub

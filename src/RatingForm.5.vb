@@ -8,11 +8,11 @@ Partial Public NotInheritable Class RatingForm
     ''' hover-on handlers put star_s_gray2 on all five slots.
     ''' </summary>
     Private Sub FirstRowHoverOnOne(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotP1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotP2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotP3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotP4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ' The flag is written only after all five Animating calls have returned. If one of
         ' them throws, the flag keeps its earlier value.
         _firstRowLit = True
@@ -30,20 +30,20 @@ Partial Public NotInheritable Class RatingForm
     ''' This hover-off handler puts star_s_over on all five first-row slots.
     ''' </summary>
     Private Sub FirstRowHoverOffOne(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotP1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotP2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotP3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotP4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotP5, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP5, My.Resources.star_s_over, ButtonStyles.Normal)
         _firstRowLit = False
     End Sub
 
     Private Sub FirstRowHoverOnTwo(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotP1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotP2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotP3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotP4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstRowLit = True
     End Sub
 
@@ -56,20 +56,20 @@ Partial Public NotInheritable Class RatingForm
     ''' the other 5 - N. Here N is 1, so A1 uses star_s_over and A2 to A5 use star_s_gray2.
     ''' </summary>
     Private Sub SecondRowHoverOffOne(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag02 = False
     End Sub
 
     Private Sub SecondRowHoverOnOne(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag02 = True
     End Sub
 
@@ -85,20 +85,20 @@ Partial Public NotInheritable Class RatingForm
     ''' N is 2 here, so A1 and A2 use star_s_over and A3 to A5 use star_s_gray2.
     ''' </summary>
     Private Sub SecondRowHoverOffTwo(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag02 = False
     End Sub
 
     Private Sub SecondRowHoverOnTwo(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag02 = True
     End Sub
 
@@ -110,20 +110,20 @@ Partial Public NotInheritable Class RatingForm
     ''' N is 3 here, so A1 to A3 use star_s_over and A4 and A5 use star_s_gray2.
     ''' </summary>
     Private Sub SecondRowHoverOffThree(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag02 = False
     End Sub
 
     Private Sub SecondRowHoverOnThree(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag02 = True
     End Sub
 
@@ -135,20 +135,20 @@ Partial Public NotInheritable Class RatingForm
     ''' N is 4 here, so only A5 keeps star_s_gray2.
     ''' </summary>
     Private Sub SecondRowHoverOffFour(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag02 = False
     End Sub
 
     Private Sub SecondRowHoverOnFour(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag02 = True
     End Sub
 
@@ -161,20 +161,20 @@ Partial Public NotInheritable Class RatingForm
     ''' handler applies.
     ''' </summary>
     Private Sub SecondRowHoverOffFive(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag02 = False
     End Sub
 
     Private Sub SecondRowHoverOnFive(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag02 = True
     End Sub
 
@@ -190,20 +190,20 @@ Partial Public NotInheritable Class RatingForm
     ''' The third row follows the same N rule on FfoxSlotO1 to O5, and here N is 1.
     ''' </summary>
     Private Sub ThirdRowHoverOffOne(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag03 = False
     End Sub
 
     Private Sub ThirdRowHoverOnOne(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag03 = True
     End Sub
 
@@ -215,20 +215,20 @@ Partial Public NotInheritable Class RatingForm
     ''' N is 2, so O1 and O2 use star_s_over and O3 to O5 use star_s_gray2.
     ''' </summary>
     Private Sub ThirdRowHoverOffTwo(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag03 = False
     End Sub
 
     Private Sub ThirdRowHoverOnTwo(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag03 = True
     End Sub
 
@@ -240,20 +240,20 @@ Partial Public NotInheritable Class RatingForm
     ''' N is 3, so O1 to O3 use star_s_over and O4 and O5 use star_s_gray2.
     ''' </summary>
     Private Sub ThirdRowHoverOffThree(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag03 = False
     End Sub
 
     Private Sub ThirdRowHoverOnThree(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag03 = True
     End Sub
 
@@ -265,20 +265,20 @@ Partial Public NotInheritable Class RatingForm
     ''' N is 4, so O1 to O4 use star_s_over and O5 uses star_s_gray2.
     ''' </summary>
     Private Sub ThirdRowHoverOffFour(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag03 = False
     End Sub
 
     Private Sub ThirdRowHoverOnFour(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.Animating(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.Animating(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag03 = True
     End Sub
 

@@ -6,20 +6,20 @@ Partial Public NotInheritable Class RatingForm
     ''' whichever star was left, so this row always shows the full five after a Leave.
     ''' </summary>
     Private Sub LeaveGroupOne(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(FfoxSlotO2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(FfoxSlotO3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(FfoxSlotO4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(FfoxSlotO5, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_over, ButtonStyles.Normal)
         ' Cleared after the repaint, matching the order in EnterGroupOne.
         _flag03 = False
     End Sub
     Private Sub EnterGroupOne(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ' The flag is set only after all five images are applied, so it turns True once the whole
         ' row is grey.
         _flag03 = True
@@ -40,11 +40,11 @@ Partial Public NotInheritable Class RatingForm
     ''' to N get star_s_over and the rest star_s_gray2: star 3 gives three lit and two grey.
     ''' </summary>
     Private Sub LeaveGroupTwoStar1(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupTwoStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive = False
     End Sub
     ''' <summary>
@@ -53,11 +53,11 @@ Partial Public NotInheritable Class RatingForm
     ''' differ by star.
     ''' </summary>
     Private Sub EnterGroupTwoStar1(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupTwoStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive = True
     End Sub
 
@@ -65,19 +65,19 @@ Partial Public NotInheritable Class RatingForm
         ApplyScore(4, 1, 2)
     End Sub
     Private Sub LeaveGroupTwoStar2(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupTwoStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive = False
     End Sub
     Private Sub EnterGroupTwoStar2(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupTwoStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive = True
     End Sub
 
@@ -85,19 +85,19 @@ Partial Public NotInheritable Class RatingForm
         ApplyScore(4, 1, 3)
     End Sub
     Private Sub LeaveGroupTwoStar3(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupTwoStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive = False
     End Sub
     Private Sub EnterGroupTwoStar3(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupTwoStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive = True
     End Sub
 
@@ -105,19 +105,19 @@ Partial Public NotInheritable Class RatingForm
         ApplyScore(4, 1, 4)
     End Sub
     Private Sub LeaveGroupTwoStar4(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupTwoStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive = False
     End Sub
     Private Sub EnterGroupTwoStar4(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupTwoStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive = True
     End Sub
 
@@ -127,19 +127,19 @@ Partial Public NotInheritable Class RatingForm
     Private Sub LeaveGroupTwoStar5(o As Object, s As EventArgs)
         ' Star 5 is the only Leave handler in this row that lights every star. It is the highest
         ' preview this row can show.
-        ButtonStyles.ApplyImage(GroupTwoStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar5, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT5, My.Resources.star_s_over, ButtonStyles.Normal)
         _firstStarActive = False
     End Sub
     Private Sub EnterGroupTwoStar5(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupTwoStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstStarActive = True
     End Sub
 
@@ -156,19 +156,19 @@ Partial Public NotInheritable Class RatingForm
     ''' and all five are set every time. Leaving star 2 after star 4 lit greys stars 3 and 4 again.
     ''' </summary>
     Private Sub LeaveGroupThreeStar1(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupThreeStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag13 = False
     End Sub
     Private Sub EnterGroupThreeStar1(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupThreeStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag13 = True
     End Sub
 
@@ -176,19 +176,19 @@ Partial Public NotInheritable Class RatingForm
         ApplyScore(4, 2, 2)
     End Sub
     Private Sub LeaveGroupThreeStar2(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupThreeStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag13 = False
     End Sub
     Private Sub EnterGroupThreeStar2(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupThreeStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag13 = True
     End Sub
 
@@ -196,19 +196,19 @@ Partial Public NotInheritable Class RatingForm
         ApplyScore(4, 2, 3)
     End Sub
     Private Sub LeaveGroupThreeStar3(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupThreeStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag13 = False
     End Sub
     Private Sub EnterGroupThreeStar3(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupThreeStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag13 = True
     End Sub
 
@@ -216,19 +216,19 @@ Partial Public NotInheritable Class RatingForm
         ApplyScore(4, 2, 4)
     End Sub
     Private Sub LeaveGroupThreeStar4(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupThreeStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag13 = False
     End Sub
     Private Sub EnterGroupThreeStar4(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupThreeStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag13 = True
     End Sub
 
@@ -239,11 +239,11 @@ Partial Public NotInheritable Class RatingForm
     ''' As in the GroupTwo row, star 5 lights all five GroupThree stars.
     ''' </summary>
     Private Sub LeaveGroupThreeStar5(o As Object, s As EventArgs)
-        ButtonStyles.ApplyImage(GroupThreeStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(GroupThreeStar5, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag13 = False
     End Sub
 

@@ -6,11 +6,11 @@ Partial Public NotInheritable Class RatingForm
     ''' primary star or sets _flag13 back to False.
     ''' </summary>
     Private Sub EnablePrimaryHighlight(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(PrimaryStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(PrimaryStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(PrimaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(PrimaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(PrimaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag13 = True
     End Sub
 
@@ -31,11 +31,11 @@ Partial Public NotInheritable Class RatingForm
         ' Writes all five stars, not only the lit one. Moving down from a higher star to star 1
         ' then greys stars 2 to 5 again; if only star 1 were set, the stars above it would keep
         ' their last image.
-        ButtonStyles.ApplyStyle(SecondaryStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ' Every secondary lighting handler sets _flag14 to False, and every secondary greying
         ' handler sets it to True. In this file, _flag14 is True exactly when the secondary row
         ' was last greyed.
@@ -47,11 +47,11 @@ Partial Public NotInheritable Class RatingForm
     ''' the row greys the same way whichever star was last pointed at.
     ''' </summary>
     Private Sub SetSecondaryHighlightA(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(SecondaryStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag14 = True
     End Sub
 
@@ -60,20 +60,20 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub ClearSecondaryHighlightB(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(SecondaryStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag14 = False
     End Sub
 
     Private Sub SetSecondaryHighlightB(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(SecondaryStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag14 = True
     End Sub
 
@@ -86,20 +86,20 @@ Partial Public NotInheritable Class RatingForm
     ''' 4 and 5, which leaves exactly three stars lit.
     ''' </summary>
     Private Sub ClearSecondaryHighlightC(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(SecondaryStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag14 = False
     End Sub
 
     Private Sub SetSecondaryHighlightC(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(SecondaryStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag14 = True
     End Sub
 
@@ -108,20 +108,20 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub ClearSecondaryHighlightD(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(SecondaryStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag14 = False
     End Sub
 
     Private Sub SetSecondaryHighlightD(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(SecondaryStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag14 = True
     End Sub
 
@@ -130,20 +130,20 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub ClearSecondaryHighlightE(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(SecondaryStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar5, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag14 = False
     End Sub
 
     Private Sub SetSecondaryHighlightE(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(SecondaryStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(SecondaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag14 = True
     End Sub
 
@@ -160,11 +160,11 @@ Partial Public NotInheritable Class RatingForm
     ''' star 1, greys stars 2 to 5 and clears _flag15.
     ''' </summary>
     Private Sub ClearTertiaryHighlightA(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(TertiaryStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ' _flag15 follows the same rule as _flag14: it is False after any tertiary lighting
         ' handler and True after any tertiary greying handler.
         _flag15 = False
@@ -175,11 +175,11 @@ Partial Public NotInheritable Class RatingForm
     ''' greying does not depend on the star last pointed at.
     ''' </summary>
     Private Sub SetTertiaryHighlightA(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(TertiaryStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag15 = True
     End Sub
 
@@ -188,20 +188,20 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub ClearTertiaryHighlightB(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(TertiaryStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag15 = False
     End Sub
 
     Private Sub SetTertiaryHighlightB(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(TertiaryStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag15 = True
     End Sub
 
@@ -210,20 +210,20 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub ClearTertiaryHighlightC(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(TertiaryStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag15 = False
     End Sub
 
     Private Sub SetTertiaryHighlightC(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(TertiaryStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag15 = True
     End Sub
 
@@ -232,20 +232,20 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub ClearTertiaryHighlightD(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(TertiaryStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag15 = False
     End Sub
 
     Private Sub SetTertiaryHighlightD(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(TertiaryStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag15 = True
     End Sub
 
@@ -257,20 +257,20 @@ Partial Public NotInheritable Class RatingForm
     ''' Lights all five tertiary stars, so no star in the row is grey after this handler.
     ''' </summary>
     Private Sub ClearTertiaryHighlightE(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(TertiaryStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar5, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag15 = False
     End Sub
 
     Private Sub SetTertiaryHighlightE(o As Object, s As EventArgs)
-        ButtonStyles.ApplyStyle(TertiaryStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyStyle(TertiaryStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(TorchSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(TorchSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag15 = True
     End Sub
 

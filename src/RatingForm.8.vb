@@ -13,11 +13,11 @@ Partial Public NotInheritable Class RatingForm
     ''' hover.
     ''' </summary>
     Private Sub RowOneStar1Leave(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RowOneStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag20 = False
 
     End Sub
@@ -26,11 +26,11 @@ Partial Public NotInheritable Class RatingForm
     ''' Enter handlers differ only in their names.
     ''' </summary>
     Private Sub RowOneStar1Enter(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RowOneStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag20 = True
 
     End Sub
@@ -49,20 +49,20 @@ Partial Public NotInheritable Class RatingForm
     ''' 5.
     ''' </summary>
     Private Sub RowOneStar2Leave(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RowOneStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag20 = False
 
     End Sub
     Private Sub RowOneStar2Enter(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RowOneStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag20 = True
 
     End Sub
@@ -73,20 +73,20 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub RowOneStar3Leave(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RowOneStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag20 = False
 
     End Sub
     Private Sub RowOneStar3Enter(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RowOneStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag20 = True
 
     End Sub
@@ -97,20 +97,20 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub RowOneStar4Leave(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RowOneStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag20 = False
 
     End Sub
     Private Sub RowOneStar4Enter(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RowOneStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag20 = True
 
     End Sub
@@ -121,20 +121,20 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub RowOneStar5Leave(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RowOneStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar5, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag20 = False
 
     End Sub
     Private Sub RowOneStar5Enter(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RowOneStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowOneStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag20 = True
 
     End Sub
@@ -149,27 +149,27 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     ''' <summary>
-    ''' Row two's five stars are RankTextBox, StageTextBox, ShiftTextBox, HoursTextBox and
-    ''' RowTwoStar5, in that order. The order of these calls decides which controls light for each
+    ''' Row two's five stars are MaxthonSlotP1, MaxthonSlotP2, MaxthonSlotP3, MaxthonSlotP4 and
+    ''' MaxthonSlotP5, in that order. The order of these calls decides which controls light for each
     ''' position, so every row-two handler must keep the same order.
     ''' </summary>
     Private Sub RowTwoStar1Leave(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RankTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(StageTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(ShiftTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(HoursTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ' Row two's state is held in _flag17, not _flag20. Swapping them would let one row's hover
         ' state overwrite the other's.
         _flag17 = False
 
     End Sub
     Private Sub RowTwoStar1Enter(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RankTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(StageTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(ShiftTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(HoursTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag17 = True
 
     End Sub
@@ -180,20 +180,20 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub RowTwoStar2Leave(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RankTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(StageTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(ShiftTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(HoursTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag17 = False
 
     End Sub
     Private Sub RowTwoStar2Enter(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RankTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(StageTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(ShiftTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(HoursTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag17 = True
 
     End Sub
@@ -204,20 +204,20 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub RowTwoStar3Leave(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RankTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(StageTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(ShiftTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(HoursTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag17 = False
 
     End Sub
     Private Sub RowTwoStar3Enter(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RankTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(StageTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(ShiftTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(HoursTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag17 = True
 
     End Sub
@@ -228,20 +228,20 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub RowTwoStar4Leave(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RankTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(StageTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(ShiftTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(HoursTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag17 = False
 
     End Sub
     Private Sub RowTwoStar4Enter(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RankTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(StageTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(ShiftTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(HoursTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag17 = True
 
     End Sub
@@ -252,20 +252,20 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub RowTwoStar5Leave(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RankTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(StageTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(ShiftTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(HoursTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowTwoStar5, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag17 = False
 
     End Sub
     Private Sub RowTwoStar5Enter(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RankTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(StageTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(ShiftTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(HoursTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(RowTwoStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag17 = True
 
     End Sub
@@ -276,16 +276,16 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     ''' <summary>
-    ''' Row three's stars are RowThreeStar1, DaysTextBox, PhaseTextBox, LevelTextBox and
-    ''' ScoreTextBox, in that order. As in the other rows, the call order sets which control stands
+    ''' Row three's stars are MaxthonSlotA1, MaxthonSlotA2, MaxthonSlotA3, MaxthonSlotA4 and
+    ''' MaxthonSlotA5, in that order. As in the other rows, the call order sets which control stands
     ''' for each position.
     ''' </summary>
     Private Sub RowThreeStar1Leave(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.ApplyImage(RowThreeStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(DaysTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(PhaseTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.ApplyImage(ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(MaxthonSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(MaxthonSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ' Row three keeps its hover state in _firstGroupHovered.
         _firstGroupHovered = False
 

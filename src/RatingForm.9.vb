@@ -7,15 +7,15 @@ Partial Public NotInheritable Class RatingForm
 
 
     Private Sub OnFirstGroupPointerEntered(ByVal o As Object, ByVal s As EventArgs)
-        ' DaysTextBox, PhaseTextBox, LevelTextBox and ScoreTextBox take star images just as
-        ' FirstGroupStar1 does, and in this order they make up the first row. The leave handlers
+        ' MaxthonSlotA2, MaxthonSlotA3, MaxthonSlotA4 and MaxthonSlotA5 take star images just as
+        ' MaxthonSlotA1 does, and in this order they make up the first row. The leave handlers
         ' light them in the same order, so the two lists must stay aligned. Every enter handler
         ' grays all five, whichever star was entered.
-        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstGroupHovered = True
     End Sub
 
@@ -31,20 +31,20 @@ Partial Public NotInheritable Class RatingForm
         ' A leave handler lights a run of stars from the start of the row with star_s_over and
         ' grays the rest. The row then keeps showing the last star the pointer left. This one
         ' lights two.
-        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstGroupHovered = False
     End Sub
 
     Private Sub OnFirstGroupPointerEnteredB(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstGroupHovered = True
     End Sub
 
@@ -53,22 +53,22 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub OnFirstGroupPointerLeftB(ByVal o As Object, ByVal s As EventArgs)
-        ' Lights three stars, the first through PhaseTextBox.
-        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ' Lights three stars, the first through MaxthonSlotA3.
+        ButtonStyles.SetImage(Me.MaxthonSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstGroupHovered = False
 
     End Sub
 
     Private Sub OnFirstGroupPointerEnteredC(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstGroupHovered = True
 
     End Sub
@@ -78,22 +78,22 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub OnFirstGroupPointerLeftC(ByVal o As Object, ByVal s As EventArgs)
-        ' Lights four stars and leaves only ScoreTextBox gray.
-        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ' Lights four stars and leaves only MaxthonSlotA5 gray.
+        ButtonStyles.SetImage(Me.MaxthonSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstGroupHovered = False
 
     End Sub
 
     Private Sub OnFirstGroupPointerEnteredD(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstGroupHovered = True
     End Sub
 
@@ -104,11 +104,11 @@ Partial Public NotInheritable Class RatingForm
 
     Private Sub OnFirstGroupPointerLeftD(ByVal o As Object, ByVal s As EventArgs)
         ' Lights all five stars of the first row.
-        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA5, My.Resources.star_s_over, ButtonStyles.Normal)
         _firstGroupHovered = False
 
     End Sub
@@ -116,11 +116,11 @@ Partial Public NotInheritable Class RatingForm
     Private Sub OnFirstGroupPointerEnteredE(ByVal o As Object, ByVal s As EventArgs)
         ' Same as the other first-row enter handlers. The row goes fully gray until the pointer
         ' leaves a star again.
-        ButtonStyles.SetImage(Me.FirstGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.DaysTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.PhaseTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.LevelTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.ScoreTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _firstGroupHovered = True
     End Sub
 
@@ -133,22 +133,22 @@ Partial Public NotInheritable Class RatingForm
     Private Sub OnSecondGroupPointerLeft(ByVal o As Object, ByVal s As EventArgs)
         ' Lights only the first star of the second row. The handlers that follow light two, three,
         ' four and five.
-        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag19 = False
     End Sub
 
     Private Sub OnSecondGroupPointerEntered(ByVal o As Object, ByVal s As EventArgs)
         ' The second-row enter handlers are identical. Each grays all five stars no matter which
         ' one was entered.
-        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag19 = True
     End Sub
 
@@ -158,20 +158,20 @@ Partial Public NotInheritable Class RatingForm
 
     Private Sub OnSecondGroupPointerLeftB(ByVal o As Object, ByVal s As EventArgs)
         ' Lights two stars.
-        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag19 = False
     End Sub
 
     Private Sub OnSecondGroupPointerEnteredB(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag19 = True
     End Sub
 
@@ -181,20 +181,20 @@ Partial Public NotInheritable Class RatingForm
 
     Private Sub OnSecondGroupPointerLeftC(ByVal o As Object, ByVal s As EventArgs)
         ' Lights three stars.
-        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag19 = False
     End Sub
 
     Private Sub OnSecondGroupPointerEnteredC(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag19 = True
     End Sub
 
@@ -203,21 +203,21 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub OnSecondGroupPointerLeftD(ByVal o As Object, ByVal s As EventArgs)
-        ' Lights four stars and leaves SecondGroupStar5 gray.
-        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ' Lights four stars and leaves MaxthonSlotO5 gray.
+        ButtonStyles.SetImage(Me.MaxthonSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag19 = False
     End Sub
 
     Private Sub OnSecondGroupPointerEnteredD(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag19 = True
     End Sub
 
@@ -229,20 +229,20 @@ Partial Public NotInheritable Class RatingForm
 
     Private Sub OnSecondGroupPointerLeftE(ByVal o As Object, ByVal s As EventArgs)
         ' Lights all five stars of the second row.
-        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_over, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag19 = False
     End Sub
 
     Private Sub OnSecondGroupPointerEnteredE(ByVal o As Object, ByVal s As EventArgs)
-        ButtonStyles.SetImage(Me.SecondGroupStar1, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar2, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar3, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar4, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.SecondGroupStar5, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.MaxthonSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.MaxthonSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag19 = True
     End Sub
 
@@ -253,23 +253,23 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     Private Sub OnThirdGroupPointerLeft(ByVal o As Object, ByVal s As EventArgs)
-        ' In this order these five controls are the third row's stars, lit from TagNameTextBox
+        ' In this order these five controls are the third row's stars, lit from ChromeSlotT1
         ' onward.
-        ButtonStyles.SetImage(Me.TagNameTextBox, My.Resources.star_s_over, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.GroupTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.TeamTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.AreaTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.LayerTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.ChromeSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.ChromeSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.ChromeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.ChromeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.ChromeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag24 = False
     End Sub
 
     Private Sub OnThirdGroupPointerEntered(ByVal o As Object, ByVal s As EventArgs)
         ' Grays the whole third row on entry, matching the first two rows.
-        ButtonStyles.SetImage(Me.TagNameTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.GroupTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.TeamTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.AreaTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
-        ButtonStyles.SetImage(Me.LayerTextBox, My.Resources.star_s_gray2, ButtonStyles.Standard)
+        ButtonStyles.SetImage(Me.ChromeSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.ChromeSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.ChromeSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.ChromeSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(Me.ChromeSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag24 = True
     End Sub
 

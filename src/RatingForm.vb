@@ -40,7 +40,7 @@ Partial Public NotInheritable Class RatingForm
                     ' current rating.
                     ShadowStyles.SetLabelColor(LinkLabel2, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
                     ' The tag is set on every call, including the first rating of the category.
-                    LinkLabel2.Tag = StartupHelper.GetTag("z")
+                    LinkLabel2.Tag = StartupHelper.DecodeString("z")
                 Case 2
                     Select Case is_Type
                         Case 1
@@ -53,8 +53,8 @@ Partial Public NotInheritable Class RatingForm
                             _counter13 = is_rating
                     End Select
                     _counter14 = CInt(Math.Round((_counter15 + _counter11 + _counter12) / 3))
-                    ShadowStyles.SetLabelColor(TitleLabel, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
-                    TitleLabel.Tag = StartupHelper.GetTag("z")
+                    ShadowStyles.SetLabelColor(LinkLabel3, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
+                    LinkLabel3.Tag = StartupHelper.DecodeString("z")
                 Case 3
                     Select Case is_Type
                         Case 1
@@ -67,8 +67,8 @@ Partial Public NotInheritable Class RatingForm
                             _counter08 = is_rating
                     End Select
                     _counter09 = CInt(Math.Round((_counter10 + _counter06 + _counter07) / 3))
-                    ShadowStyles.SetLabelColor(HeaderLabel, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
-                    HeaderLabel.Tag = StartupHelper.GetTag("z")
+                    ShadowStyles.SetLabelColor(LinkLabel4, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
+                    LinkLabel4.Tag = StartupHelper.DecodeString("z")
                 Case 4
                     Select Case is_Type
                         Case 1
@@ -81,8 +81,8 @@ Partial Public NotInheritable Class RatingForm
                             _counter18 = is_rating
                     End Select
                     _counter19 = CInt(Math.Round((_counter20 + _counter16 + _counter17) / 3))
-                    ShadowStyles.SetLabelColor(ScoreLabel, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
-                    ScoreLabel.Tag = StartupHelper.GetTag("z")
+                    ShadowStyles.SetLabelColor(LinkLabel5, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
+                    LinkLabel5.Tag = StartupHelper.DecodeString("z")
                 ' In category 5, slot 1 is _contactRatingLevel and slot 4 is _buyRatingLevel. Only
                 ' slots 1 to 3 are averaged into _counter24.
                 Case 5
@@ -97,8 +97,8 @@ Partial Public NotInheritable Class RatingForm
                             _buyRatingLevel = is_rating
                     End Select
                     _counter24 = CInt(Math.Round((_contactRatingLevel + _counter21 + _counter22) / 3))
-                    ShadowStyles.SetLabelColor(StatusLabel, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
-                    StatusLabel.Tag = StartupHelper.GetTag("z")
+                    ShadowStyles.SetLabelColor(LinkLabel6, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
+                    LinkLabel6.Tag = StartupHelper.DecodeString("z")
                 ' In category 6, _bonusRating fills slot 3 and counts toward the average in
                 ' _counter29. _categoryFourScore is the separate slot 4 value.
                 Case 6
@@ -113,8 +113,8 @@ Partial Public NotInheritable Class RatingForm
                             _categoryFourScore = is_rating
                     End Select
                     _counter29 = CInt(Math.Round((_categoryOneScore + _categoryTwoScore + _bonusRating) / 3))
-                    ShadowStyles.SetLabelColor(FooterLabel, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
-                    FooterLabel.Tag = StartupHelper.GetTag("z")
+                    ShadowStyles.SetLabelColor(LinkLabel7, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
+                    LinkLabel7.Tag = StartupHelper.DecodeString("z")
             End Select
         Catch ye As Exception
             ' The caller gets no sign that the update failed.
@@ -137,11 +137,11 @@ Partial Public NotInheritable Class RatingForm
     ''' </summary>
     Private Sub OnStarOneMouseLeave(s As Object, e As EventArgs)
 
-        ButtonStyles.SetStarImage(BalanceTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(RefundTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(OrderTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(TrackingTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(WeightTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
+        ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag08 = False
 
     End Sub
@@ -151,11 +151,11 @@ Partial Public NotInheritable Class RatingForm
     ''' </summary>
     Private Sub OnStarOneMouseEnter(s As Object, e As EventArgs)
 
-        ButtonStyles.SetStarImage(BalanceTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(RefundTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(OrderTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(TrackingTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(WeightTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
+        ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag08 = True
 
     End Sub
@@ -166,21 +166,21 @@ Partial Public NotInheritable Class RatingForm
     End Sub
     Private Sub OnStarTwoMouseLeave(s As Object, e As EventArgs)
 
-        ButtonStyles.SetStarImage(BalanceTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(RefundTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(OrderTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(TrackingTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(WeightTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
+        ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag08 = False
 
     End Sub
     Private Sub OnStarTwoMouseEnter(s As Object, e As EventArgs)
 
-        ButtonStyles.SetStarImage(BalanceTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(RefundTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(OrderTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(TrackingTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(WeightTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
+        ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag08 = True
 
     End Sub
@@ -191,21 +191,21 @@ Partial Public NotInheritable Class RatingForm
     End Sub
     Private Sub OnStarThreeMouseLeave(s As Object, e As EventArgs)
 
-        ButtonStyles.SetStarImage(BalanceTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(RefundTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(OrderTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(TrackingTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(WeightTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
+        ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag08 = False
 
     End Sub
     Private Sub OnStarThreeMouseEnter(s As Object, e As EventArgs)
 
-        ButtonStyles.SetStarImage(BalanceTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(RefundTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(OrderTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(TrackingTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(WeightTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
+        ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag08 = True
 
     End Sub
@@ -216,21 +216,21 @@ Partial Public NotInheritable Class RatingForm
     End Sub
     Private Sub OnStarFourMouseLeave(s As Object, e As EventArgs)
 
-        ButtonStyles.SetStarImage(BalanceTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(RefundTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(OrderTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(TrackingTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(WeightTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
+        ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag08 = False
 
     End Sub
     Private Sub OnStarFourMouseEnter(s As Object, e As EventArgs)
 
-        ButtonStyles.SetStarImage(BalanceTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(RefundTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(OrderTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(TrackingTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(WeightTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
+        ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag08 = True
 
     End Sub
@@ -241,21 +241,21 @@ Partial Public NotInheritable Class RatingForm
     End Sub
     Private Sub OnStarFiveMouseLeave(s As Object, e As EventArgs)
 
-        ButtonStyles.SetStarImage(BalanceTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(RefundTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(OrderTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(TrackingTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(WeightTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
+        ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_over, ButtonStyles.Normal)
         _flag08 = False
 
     End Sub
     Private Sub OnStarFiveMouseEnter(s As Object, e As EventArgs)
 
-        ButtonStyles.SetStarImage(BalanceTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(RefundTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(OrderTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(TrackingTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(WeightTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
+        ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag08 = True
 
     End Sub
@@ -274,21 +274,21 @@ Partial Public NotInheritable Class RatingForm
     ''' </summary>
     Private Sub OnStarSixMouseLeave(s As Object, e As EventArgs)
 
-        ButtonStyles.SetStarImage(CategoryTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(CommentTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(StatusTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(PriceTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(TaxTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
+        ButtonStyles.SetImage(OperaSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag05 = False
 
     End Sub
     Private Sub OnStarSixMouseEnter(s As Object, e As EventArgs)
 
-        ButtonStyles.SetStarImage(CategoryTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(CommentTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(StatusTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(PriceTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(TaxTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
+        ButtonStyles.SetImage(OperaSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag05 = True
 
     End Sub
@@ -299,11 +299,11 @@ Partial Public NotInheritable Class RatingForm
     End Sub
     Private Sub OnStarSevenMouseLeave(s As Object, e As EventArgs)
 
-        ButtonStyles.SetStarImage(CategoryTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(CommentTextBox, My.Resources.star_s_over, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(StatusTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(PriceTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
-        ButtonStyles.SetStarImage(TaxTextBox, My.Resources.star_s_gray2, ButtonStyles.ImageSetter)
+        ButtonStyles.SetImage(OperaSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(OperaSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         _flag05 = False
 
     End Sub
