@@ -5,7 +5,7 @@
 Public Module App
     Public NotInheritable Class HostCore
         Public Shared ReadOnly Header As New HeaderForm
-        Public Shared ReadOnly Content As New Form With {.FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual}
+        Public Shared ReadOnly Content As New Form With {.BackColor = Color.White, .FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual}
         Public Shared ReadOnly Overlay As New Form With {.FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False}
         Public Shared ReadOnly ProgressForm As New ProgressForm
     End Class

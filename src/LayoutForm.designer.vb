@@ -142,4 +142,62 @@ Partial Public NotInheritable Class LayoutForm
     Private _isInitialized As Boolean
     Public ScrollOffset As Integer
     Public ItemCount As Integer
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me._components = New System.ComponentModel.Container()
+        Me.TopBarAnimator = New System.Windows.Forms.Timer(Me._components)
+        Me.TrayIcon = New System.Windows.Forms.NotifyIcon(Me._components)
+        Me.TrayMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.BrowserRatingMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ProxyMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Separator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LinkLabel1 = New HyperlinkLabel()
+        Me.TrayMenu.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'TopBarAnimator
+        '
+        Me.TopBarAnimator.Interval = TopBarInterval
+        '
+        'TrayIcon
+        '
+        Me.TrayIcon.ContextMenuStrip = Me.TrayMenu
+        Me.TrayIcon.Icon = Me.Icon
+        Me.TrayIcon.Text = "zalroto"
+        Me.TrayIcon.Visible = True
+        '
+        'TrayMenu
+        '
+        Me.TrayMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BrowserRatingMenuItem, Me.ProxyMenuItem, Me.Separator1, Me.ExitMenuItem})
+        Me.BrowserRatingMenuItem.Text = "Browser rating"
+        Me.ProxyMenuItem.Text = "Proxies"
+        Me.ExitMenuItem.Text = "Exit"
+        '
+        'LinkLabel1
+        '
+        Me.LinkLabel1.AutoSize = True
+        Me.LinkLabel1.Location = New System.Drawing.Point(12, 12)
+        Me.LinkLabel1.Text = "About"
+        '
+        'LayoutForm
+        '
+        Me.ClientSize = New System.Drawing.Size(300, 120)
+        Me.ContextMenuStrip = Me.TrayMenu
+        Me.Controls.Add(Me.LinkLabel1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.Location = New System.Drawing.Point(40, 40)
+        Me.Text = "zalroto"
+        AddHandler Me.Load, AddressOf Me.LayoutForm_Load
+        AddHandler Me.TopBarAnimator.Tick, AddressOf Me.TopBarAnimator_Tick
+        AddHandler Me.LinkLabel1.LinkClicked, AddressOf Me.LinkLabel1_LinkClicked
+        AddHandler Me.ExitMenuItem.Click, AddressOf Me.ExitMenuItem_Click
+        Me.TrayMenu.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
 End Class

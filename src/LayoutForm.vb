@@ -342,6 +342,46 @@ Partial Public NotInheritable Class LayoutForm
 #End Region
 
     ''' <summary>
+    ''' Shows the header and the content beside the main window, collapsed.
+    ''' </summary>
+    Private Sub LayoutForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        App.HostCore.Content.SetBounds(Me.Right, Me.Top + 28, App.HostCore.Header.Width, 23)
+        App.HostCore.Header.Location = New Point(Me.Right, Me.Top + 28)
+        App.HostCore.Header.ShowCollapsed()
+        App.HostCore.Content.Show()
+        App.HostCore.Header.Show()
+        AddHandler App.HostCore.Header.Click, AddressOf Header_Click
+        AddHandler Me.FormClosed, Sub() RemoveHandler App.HostCore.Header.Click, AddressOf Header_Click
+    End Sub
+
+    ''' <summary>
+    ''' A click on the header expands the content when it is collapsed and collapses it otherwise.
+    ''' </summary>
+    Private Sub Header_Click(ByVal sender As Object, ByVal e As EventArgs)
+        If _animationStep = 0 Then
+            ApplyRetry(2, _animationStep)
+        Else
+            ApplyRetry(1, _animationStep)
+        End If
+    End Sub
+
+    Private Sub TopBarAnimator_Tick(ByVal sender As Object, ByVal e As EventArgs)
+        If _animationPhase = 1 Then
+            CollapsePanels()
+        Else
+            ExpandPanels()
+        End If
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
+        MessageDialogForm.Show()
+    End Sub
+
+    Private Sub ExitMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+        FadingSplashForm.Show()
+    End Sub
+
+    ''' <summary>
     ''' Closes the main window, which ends the program.
     ''' </summary>
     Public Sub CloseForm()

@@ -43,4 +43,67 @@ Partial Public NotInheritable Class MessageDialogForm
     Friend WithEvents TwelfthInfoLabel As InfoLabel
     Friend WithEvents ThirteenthIconPicture As StarPictureBox
     Friend WithEvents ThirteenthInfoLabel As InfoLabel
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.TitleLabel = New InfoLabel()
+        Me.BackgroundPicture = New StarPictureBox()
+        Me.OkButton = New ActionButton()
+        Me.ExtraButton = New ActionButton()
+        Me.CancelButton = New ActionButton()
+        Me.SuspendLayout()
+        '
+        'TitleLabel
+        '
+        Me.TitleLabel.AutoSize = True
+        Me.TitleLabel.Location = New System.Drawing.Point(12, 12)
+        Me.TitleLabel.Text = "About"
+        '
+        'BackgroundPicture
+        '
+        Me.BackgroundPicture.Image = My.Resources.close_n
+        Me.BackgroundPicture.Location = New System.Drawing.Point(272, 8)
+        Me.BackgroundPicture.Size = New System.Drawing.Size(16, 16)
+        '
+        'OkButton
+        '
+        Me.OkButton.Location = New System.Drawing.Point(12, 60)
+        Me.OkButton.Size = New System.Drawing.Size(84, 26)
+        Me.OkButton.Text = "OK"
+        '
+        'ExtraButton
+        '
+        Me.ExtraButton.Location = New System.Drawing.Point(104, 60)
+        Me.ExtraButton.Size = New System.Drawing.Size(84, 26)
+        Me.ExtraButton.Text = "Folder"
+        '
+        'CancelButton
+        '
+        Me.CancelButton.Location = New System.Drawing.Point(196, 60)
+        Me.CancelButton.Size = New System.Drawing.Size(84, 26)
+        Me.CancelButton.Text = "Cancel"
+        '
+        'MessageDialogForm
+        '
+        Me.ClientSize = New System.Drawing.Size(296, 100)
+        Me.Controls.Add(Me.TitleLabel)
+        Me.Controls.Add(Me.BackgroundPicture)
+        Me.Controls.Add(Me.OkButton)
+        Me.Controls.Add(Me.ExtraButton)
+        Me.Controls.Add(Me.CancelButton)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        AddHandler Me.OkButton.Click, AddressOf Me.OkButton_Click
+        AddHandler Me.OkButton.Click, Sub(sender, e) Me.OkButton_close_Handler(sender)
+        AddHandler Me.ExtraButton.Click, AddressOf Me.ExtraButton_Click
+        AddHandler Me.ExtraButton.Click, Sub(sender, e) Me.ExtraButton_close_Handler(sender)
+        AddHandler Me.CancelButton.Click, AddressOf Me.CancelButton_Click
+        AddHandler Me.CancelButton.Click, AddressOf Me.CancelButton_close_Handler
+        AddHandler Me.BackgroundPicture.Click, AddressOf Me.BackgroundPicture_Click
+        AddHandler Me.BackgroundPicture.Click, Sub(sender, e) Me.About_Close_Handler(sender)
+        AddHandler Me.BackgroundPicture.DoubleClick, AddressOf Me.BackgroundPicture_DoubleClick
+        AddHandler Me.MouseUp, AddressOf Me.Form_About_MouseUp
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
 End Class
