@@ -195,6 +195,7 @@ Partial Public NotInheritable Class LayoutForm
         AddHandler Me.TopBarAnimator.Tick, AddressOf Me.TopBarAnimator_Tick
         AddHandler Me.LinkLabel1.LinkClicked, AddressOf Me.LinkLabel1_LinkClicked
         AddHandler Me.ExitMenuItem.Click, AddressOf Me.ExitMenuItem_Click
+        AddHandler Me.ProxyMenuItem.Click, AddressOf Me.ProxyMenuItem_Click
         Me.TrayMenu.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -382,6 +382,15 @@ Partial Public NotInheritable Class LayoutForm
     End Sub
 
     ''' <summary>
+    ''' Shows the options window on its proxies panel.
+    ''' </summary>
+    Private Sub ProxyMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+        App.HostCore.ProgressForm.LoadStep = 2
+        App.HostCore.ProgressForm.Show()
+        App.HostCore.ProgressForm.ActivateAfterLoad()
+    End Sub
+
+    ''' <summary>
     ''' Closes the main window, which ends the program.
     ''' </summary>
     Public Sub CloseForm()

@@ -86,6 +86,22 @@ Partial Public NotInheritable Class ProgressForm
         End If
     End Sub
 
+    ''' <summary>
+    ''' A close by the user only hides the window, since it is the one options window.
+    ''' </summary>
+    Private Sub ProgressForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            ActivateBeforeHide()
+            Me.Hide()
+        End If
+    End Sub
+
+    Private Sub LLabel14_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
+        ReportForm.Show()
+        ReportForm.PopulateResults()
+    End Sub
+
     Private Sub awv()
         GeneralPanel.Visible = False
         ProxiesPanel.Visible = False

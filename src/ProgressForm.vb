@@ -134,4 +134,83 @@ Partial Public NotInheritable Class ProgressForm
     Private _loadAttempts As Integer
 #End Region
 
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me._components = New System.ComponentModel.Container()
+        Me.GeneralPanel = New ___zalroto.Panel()
+        Me.Label23 = New ___zalroto.InfoLabel()
+        Me.ProxiesPanel = New ___zalroto.Panel()
+        Me.Options = New ___zalroto.ListItemInserter()
+        Me.LLabel14 = New ___zalroto.HyperlinkLabel()
+        Me.AccessProtectionPanel = New ___zalroto.Panel()
+        Me.FolderProtectionPanel = New ___zalroto.Panel()
+        Me.Picture22 = New ___zalroto.StarPictureBox()
+        Me.AnimateSmallLoader = New System.Windows.Forms.Timer(Me._components)
+        Me.GeneralPanel.SuspendLayout()
+        Me.ProxiesPanel.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'GeneralPanel
+        '
+        Me.GeneralPanel.Controls.Add(Me.Label23)
+        Me.GeneralPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'Label23
+        '
+        Me.Label23.AutoSize = True
+        Me.Label23.Location = New System.Drawing.Point(12, 12)
+        '
+        'ProxiesPanel
+        '
+        Me.ProxiesPanel.Controls.Add(Me.Options)
+        Me.ProxiesPanel.Controls.Add(Me.LLabel14)
+        Me.ProxiesPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'Options
+        '
+        Me.Options.Location = New System.Drawing.Point(12, 12)
+        Me.Options.Size = New System.Drawing.Size(600, 240)
+        Me.Options.View = System.Windows.Forms.View.Details
+        '
+        'LLabel14
+        '
+        Me.LLabel14.AutoSize = True
+        Me.LLabel14.Location = New System.Drawing.Point(12, 262)
+        Me.LLabel14.Text = "Ping"
+        '
+        'AccessProtectionPanel
+        '
+        Me.AccessProtectionPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'FolderProtectionPanel
+        '
+        Me.FolderProtectionPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'Picture22
+        '
+        Me.Picture22.Image = My.Resources.PlaceholderBitmap
+        Me.Picture22.Location = New System.Drawing.Point(600, 262)
+        Me.Picture22.Size = New System.Drawing.Size(16, 16)
+        '
+        'ProgressForm
+        '
+        Me.ClientSize = New System.Drawing.Size(624, 290)
+        Me.Controls.Add(Me.Picture22)
+        Me.Controls.Add(Me.GeneralPanel)
+        Me.Controls.Add(Me.ProxiesPanel)
+        Me.Controls.Add(Me.AccessProtectionPanel)
+        Me.Controls.Add(Me.FolderProtectionPanel)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.Text = "Options"
+        AddHandler Me.Load, AddressOf Me.InitializeLayout
+        AddHandler Me.FormClosing, AddressOf Me.ProgressForm_FormClosing
+        AddHandler Me.LLabel14.LinkClicked, AddressOf Me.LLabel14_LinkClicked
+        Me.GeneralPanel.ResumeLayout(False)
+        Me.GeneralPanel.PerformLayout()
+        Me.ProxiesPanel.ResumeLayout(False)
+        Me.ProxiesPanel.PerformLayout()
+        Me.ResumeLayout(False)
+    End Sub
+
 End Class
