@@ -196,6 +196,7 @@ Partial Public NotInheritable Class LayoutForm
         AddHandler Me.LinkLabel1.LinkClicked, AddressOf Me.LinkLabel1_LinkClicked
         AddHandler Me.ExitMenuItem.Click, AddressOf Me.ExitMenuItem_Click
         AddHandler Me.ProxyMenuItem.Click, AddressOf Me.ProxyMenuItem_Click
+        AddHandler Me.BrowserRatingMenuItem.Click, AddressOf Me.BrowserRatingMenuItem_Click
         Me.TrayMenu.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -381,6 +381,10 @@ Partial Public NotInheritable Class LayoutForm
         FadingSplashForm.Show()
     End Sub
 
+    Private Sub BrowserRatingMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+        RatingForm.Show()
+    End Sub
+
     ''' <summary>
     ''' Shows the options window on its proxies panel.
     ''' </summary>

@@ -340,6 +340,34 @@ Partial Public NotInheritable Class RatingForm
 
     End Sub
 
+    Private Sub OnRow4FourthLeave(ByVal o As Object, ByVal s As EventArgs)
+
+        ButtonStyles.SetImage(IeSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        _firstGroupLocked = False
+
+    End Sub
+
+    Private Sub OnRow4Star5Click(ByVal o As Object, ByVal s As EventArgs)
+
+        ApplyScore(2, 4, 5)
+
+    End Sub
+
+    Private Sub OnRow4FifthLeave(ByVal o As Object, ByVal s As EventArgs)
+
+        ButtonStyles.SetImage(IeSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(IeSlotO5, My.Resources.star_s_over, ButtonStyles.Normal)
+        _firstGroupLocked = False
+
+    End Sub
+
 #End Region
 
 End Class

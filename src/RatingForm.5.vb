@@ -287,4 +287,141 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
 #End Region
+
+#Region "image animation - top rows"
+    ''' <summary>
+    ''' The top row (FfoxSlotT1 to T5) stores category 1, slot 1. Its hover-off handler N lights
+    ''' the first N stars; TopRowHoverOn greys the row and raises _flag04.
+    ''' </summary>
+    Private Sub TopRowClickSlotA(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 1, 1)
+    End Sub
+
+    Private Sub TopRowHoverOffOne(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(FfoxSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        _flag04 = False
+    End Sub
+
+    Private Sub TopRowClickSlotB(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 1, 2)
+    End Sub
+
+    Private Sub TopRowHoverOffTwo(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(FfoxSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        _flag04 = False
+    End Sub
+
+    Private Sub TopRowClickSlotC(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 1, 3)
+    End Sub
+
+    Private Sub TopRowHoverOffThree(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(FfoxSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        _flag04 = False
+    End Sub
+
+    Private Sub TopRowClickSlotD(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 1, 4)
+    End Sub
+
+    Private Sub TopRowHoverOffFour(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(FfoxSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        _flag04 = False
+    End Sub
+
+    Private Sub TopRowClickSlotE(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 1, 5)
+    End Sub
+
+    Private Sub TopRowHoverOffFive(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(FfoxSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT5, My.Resources.star_s_over, ButtonStyles.Normal)
+        _flag04 = False
+    End Sub
+
+    Private Sub TopRowHoverOn(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(FfoxSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        _flag04 = True
+    End Sub
+
+    ''' <summary>
+    ''' Stars 1 to 4 of the first row (FfoxSlotP1 to P4) store category 1, slot 2; star 5 is
+    ''' FirstRowClickSlotA and FirstRowHoverOffOne.
+    ''' </summary>
+    Private Sub FirstRowClickStarOne(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 2, 1)
+    End Sub
+
+    Private Sub FirstRowHoverOffStarOne(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(FfoxSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        _firstRowLit = False
+    End Sub
+
+    Private Sub FirstRowClickStarTwo(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 2, 2)
+    End Sub
+
+    Private Sub FirstRowHoverOffStarTwo(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(FfoxSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        _firstRowLit = False
+    End Sub
+
+    Private Sub FirstRowClickStarThree(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 2, 3)
+    End Sub
+
+    Private Sub FirstRowHoverOffStarThree(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(FfoxSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        _firstRowLit = False
+    End Sub
+
+    Private Sub FirstRowClickStarFour(ByVal o As Object, ByVal s As EventArgs)
+        ApplyScore(1, 2, 4)
+    End Sub
+
+    Private Sub FirstRowHoverOffStarFour(ByVal o As Object, ByVal s As EventArgs)
+        ButtonStyles.SetImage(FfoxSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
+        ButtonStyles.SetImage(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
+        _firstRowLit = False
+    End Sub
+
+#End Region
 End Class

@@ -20,10 +20,12 @@ Module TestHelpers
         m.Invoke(target, New Object() {If(args, EventArgs.Empty)})
     End Sub
 
-    ''' <summary>Calls a method or reads a field of the object, public or not.</summary>
+    ''' <summary>Calls a method or reads a field or property of the object, public or not.</summary>
     Function Member(target As Object, name As String, ParamArray args As Object()) As Object
         Dim field As FieldInfo = target.GetType().GetField(name, Flags)
         If field IsNot Nothing Then Return field.GetValue(target)
+        Dim prop As PropertyInfo = target.GetType().GetProperty(name, Flags)
+        If prop IsNot Nothing Then Return prop.GetValue(target, Nothing)
         Return target.GetType().GetMethod(name, Flags).Invoke(target, args)
     End Function
 End Module
