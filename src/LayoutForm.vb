@@ -358,11 +358,7 @@ Partial Public NotInheritable Class LayoutForm
     ''' A click on the header expands the content when it is collapsed and collapses it otherwise.
     ''' </summary>
     Private Sub Header_Click(ByVal sender As Object, ByVal e As EventArgs)
-        If _animationStep = 0 Then
-            ApplyRetry(2, _animationStep)
-        Else
-            ApplyRetry(1, _animationStep)
-        End If
+        ApplyRetry(If(_animationStep = 0, 2, 1), _animationStep)
     End Sub
 
     Private Sub TopBarAnimator_Tick(ByVal sender As Object, ByVal e As EventArgs)
