@@ -14,6 +14,7 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.___zalroto.LayoutForm
+            AddHandler Me.MainForm.FormClosed, Sub() End
         End Sub
 
     End Class
