@@ -22,14 +22,9 @@ Public Class ProxyTests
     ''' <summary>Pings every row, running stepDuringRun on the ping window once while it runs.</summary>
     Private Shared Function RunPing(Optional stepDuringRun As Action(Of ReportForm) = Nothing) As ReportForm
         Dim report As ReportForm = Global.___zalroto.My.MyProject.Forms.ReportForm
-        Dim timer As New Timer With {.Interval = 1}
-        AddHandler timer.Tick, Sub()
-                                   timer.Stop()
-                                   stepDuringRun(report)
-                               End Sub
-        If stepDuringRun IsNot Nothing Then timer.Start()
+        ' Posted now, the step runs at the run's first DoEvents, before the first row is pinged.
+        If stepDuringRun IsNot Nothing Then Options.BeginInvoke(stepDuringRun, report)
         Raise(Options.LLabel14, "LinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
-        timer.Dispose()
         Return report
     End Function
 
