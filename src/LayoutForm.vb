@@ -86,12 +86,12 @@ Partial Public NotInheritable Class LayoutForm
                                 _retryCount2 = 0
                             End If
 
-                            Exit Sub
+                        Else
+
+                            App.HostCore.Header.Top -= 1
+                            _animationStep -= 1
 
                         End If
-
-                        App.HostCore.Header.Top -= 1
-                        _animationStep -= 1
 
                     End If
 
@@ -150,13 +150,13 @@ Partial Public NotInheritable Class LayoutForm
                             App.HostCore.Header.ShowExpanded()
                             Settings.IsFirstRun = True
 
-                            Exit Sub
+                        Else
+
+                            App.HostCore.Header.Top += 1
+                            App.HostCore.Content.Height += 1
+                            _animationStep += 1
 
                         End If
-
-                        App.HostCore.Header.Top += 1
-                        App.HostCore.Content.Height += 1
-                        _animationStep += 1
 
                     End If
 
@@ -250,12 +250,12 @@ Partial Public NotInheritable Class LayoutForm
                                 _retryCount2 = 0
                             End If
 
-                            Exit Sub
+                        Else
+
+                            App.HostCore.Header.Top -= 3
+                            _animationStep -= 3
 
                         End If
-
-                        App.HostCore.Header.Top -= 3
-                        _animationStep -= 3
 
                     End If
 
@@ -314,13 +314,13 @@ Partial Public NotInheritable Class LayoutForm
                             App.HostCore.Header.ShowExpanded()
                             Settings.IsFirstRun = True
 
-                            Exit Sub
+                        Else
+
+                            App.HostCore.Header.Top += 3
+                            App.HostCore.Content.Height += 3
+                            _animationStep += 3
 
                         End If
-
-                        App.HostCore.Header.Top += 3
-                        App.HostCore.Content.Height += 3
-                        _animationStep += 3
 
                     End If
 
@@ -406,7 +406,6 @@ Partial Public NotInheritable Class LayoutForm
     Private Sub ApplyRetry(ByVal phase As Integer, ByVal stepValue As Integer)
         _animationPhase = phase
         _animationStep = stepValue
-        _isFading = False
         IconSets.SetInterval(TopBarAnimator, TopBarInterval, IconSets.Default)
         TopBarAnimator.Start()
     End Sub

@@ -38,6 +38,10 @@ Public Class LayoutFormTests
                 Assert.False(App.HostCore.Overlay.Visible)
                 Assert.Equal(ChrW(&H25BC).ToString(), header.StateLabel.Text)
             Next
+            ' A finished run leaves the header laying out its arrow again.
+            header.Width = 260
+            Assert.Equal(260, header.StateLabel.Width)
+            header.Width = 250
         End Using
     End Sub
 
