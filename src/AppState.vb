@@ -1,11 +1,6 @@
 Public Module AppState
-    Public ReadOnly dom As Action = AddressOf Application.DoEvents
     Public ReadOnly Faulted As Action = Sub() IsFaulted = True
     Public IsFaulted As Boolean
-
-    Public Sub dop(operation As Action)
-        operation()
-    End Sub
 
     Public Sub SetState(operation As Action)
         operation()

@@ -8,28 +8,28 @@ Partial Public NotInheritable Class ProgressForm
         Try
             If LoadStep <> 0 Then
                 If LoadStep = 1 Then
-                    awv()
+                    HidePanels()
                     GeneralPanel.Visible = True
                 ElseIf LoadStep = 2 Then
-                    awv()
+                    HidePanels()
                     ProxiesPanel.Visible = True
                 ElseIf LoadStep = 3 Then
-                    awv()
+                    HidePanels()
                     AccessProtectionPanel.Visible = True
                 ElseIf LoadStep = 4 Then
-                    awv()
+                    HidePanels()
                     FolderProtectionPanel.Visible = True
                 End If
                 LoadStep = 0
             End If
-            Tracker.agg(StartupHelper.DecodeString(""), 0)
+            Tracker.TrackPage(StartupHelper.DecodeString(""), 0)
         Catch ex As Exception
         End Try
     End Sub
 
     Public Sub ActivateBeforeHide()
         IsLoaded = False
-        awv()
+        HidePanels()
     End Sub
 
     Private Sub InitializeLayout(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -43,34 +43,34 @@ Partial Public NotInheritable Class ProgressForm
             Me.UpdateStyles()
         Catch ex As Exception
         End Try
-        AppState.dop(AppState.dom)
-        Me.awa(Me)
+        Application.DoEvents()
+        Me.EnableDoubleBuffering(Me)
         Try
-            avz(False)
+            ShowLoader(False)
             Picture22.Visible = False
             FolderProtectionPanel.Visible = False
             ProxiesPanel.Visible = False
             AccessProtectionPanel.Visible = False
             GeneralPanel.Visible = True
-            Options.__n21e77aab7b6f74fbd7150045()
-            Options.zp = he.eee(he.eed)
-            fl.eaf(Options.zp, My.Resources.PlaceholderBitmap, StartupHelper.DecodeString("XMPJO"), Nothing, Nothing, fl.eae)
-            fl.eaf(Options.zp, My.Resources.liststate_alert, StartupHelper.DecodeString("^SZMK"), Nothing, Nothing, fl.eae)
-            fl.eaf(Options.zp, My.Resources.liststate_cross, StartupHelper.DecodeString("\MPLL"), Nothing, Nothing, fl.eae)
-            fl.eaf(Options.zp, My.Resources.liststate_done, StartupHelper.DecodeString("[PQZ"), Nothing, Nothing, fl.eae)
-            Options.zm = True
-            Options.__n425e9f4bd33fe508c4ee905e(StartupHelper.DecodeString(""), 30, HorizontalAlignment.Center)
-            Options.__n425e9f4bd33fe508c4ee905e(StartupHelper.DecodeString("q^RZ"), 140, HorizontalAlignment.Left)
-            Options.__n425e9f4bd33fe508c4ee905e(StartupHelper.DecodeString("vo" & ChrW(31) & "~[[MZLL"), 205, HorizontalAlignment.Left)
-            Options.__n425e9f4bd33fe508c4ee905e(StartupHelper.DecodeString("oPMK"), 50, HorizontalAlignment.Left)
-            Options.__n425e9f4bd33fe508c4ee905e(StartupHelper.DecodeString("mZLOPQLZ"), 170, HorizontalAlignment.Left)
-            Options.__ncc52a47ca4a422c65cb8808f(False)
-            avy()
+            Options.BeginUpdate()
+            Options.SmallImageList = New ImageList
+            Options.SmallImageList.Images.Add(StartupHelper.DecodeString("XMPJO"), My.Resources.PlaceholderBitmap)
+            Options.SmallImageList.Images.Add(StartupHelper.DecodeString("^SZMK"), My.Resources.liststate_alert)
+            Options.SmallImageList.Images.Add(StartupHelper.DecodeString("\MPLL"), My.Resources.liststate_cross)
+            Options.SmallImageList.Images.Add(StartupHelper.DecodeString("[PQZ"), My.Resources.liststate_done)
+            Options.FullRowSelect = True
+            Options.Columns.Add(StartupHelper.DecodeString(""), 30, HorizontalAlignment.Center)
+            Options.Columns.Add(StartupHelper.DecodeString("q^RZ"), 140, HorizontalAlignment.Left)
+            Options.Columns.Add(StartupHelper.DecodeString("vo" & ChrW(31) & "~[[MZLL"), 205, HorizontalAlignment.Left)
+            Options.Columns.Add(StartupHelper.DecodeString("oPMK"), 50, HorizontalAlignment.Left)
+            Options.Columns.Add(StartupHelper.DecodeString("mZLOPQLZ"), 170, HorizontalAlignment.Left)
+            Options.MultiSelect = False
+            LoadProxies()
             ProxiesPanel.Visible = False
             Me.Show()
-            axn()
-            axc()
-            Options.__n101ccf69beaea05215777d0c()
+            Me.Refresh()
+            Me.Activate()
+            Options.EndUpdate()
             ApplyTheme()
         Catch ex As Exception
         End Try
@@ -78,11 +78,11 @@ Partial Public NotInheritable Class ProgressForm
 
     Public Sub ApplyTheme()
         If Settings.IsLocked Then
-            bo.dnk(Label23, StartupHelper.DecodeString("zQ^]SZ["), bo.dmq)
+            Label23.Text = StartupHelper.DecodeString("zQ^]SZ[")
             Label23.ForeColor = FontSets.GetHighlightColor(FontSets.ColorGetter)
         Else
-            bo.dnk(Label23, StartupHelper.DecodeString("{VL^]SZ["), bo.dmq)
-            Label23.ForeColor = cq.dql(255, 183, 183, 183, cq.dqk)
+            Label23.Text = StartupHelper.DecodeString("{VL^]SZ[")
+            Label23.ForeColor = Color.FromArgb(255, 183, 183, 183)
         End If
     End Sub
 
@@ -102,21 +102,21 @@ Partial Public NotInheritable Class ProgressForm
         ReportForm.PopulateResults()
     End Sub
 
-    Private Sub awv()
+    Private Sub HidePanels()
         GeneralPanel.Visible = False
         ProxiesPanel.Visible = False
         AccessProtectionPanel.Visible = False
         FolderProtectionPanel.Visible = False
     End Sub
 
-    Private Sub awa(ByVal control As Control)
+    Private Sub EnableDoubleBuffering(ByVal control As Control)
         Dim doubleBuffered = GetType(Control).GetProperty("DoubleBuffered", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         For Each child As Control In control.Controls
             doubleBuffered.SetValue(child, True, Nothing)
         Next
     End Sub
 
-    Private Sub avz(ByVal visible As Boolean)
+    Private Sub ShowLoader(ByVal visible As Boolean)
         Picture22.Visible = visible
     End Sub
 
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class ProgressForm
     ''' Fills the proxy list from proxies.txt beside the program: one proxy a line, the row's text
     ''' and its sub-items 1 to 5 separated by commas.
     ''' </summary>
-    Private Sub avy()
+    Private Sub LoadProxies()
         For Each line As String In IO.File.ReadAllLines(IO.Path.Combine(Settings.ProgramFilesPath, "proxies.txt"))
             If line.Trim() = "" Then Continue For
             Dim fields As String() = line.Split(","c)
@@ -135,14 +135,6 @@ Partial Public NotInheritable Class ProgressForm
             row.UseItemStyleForSubItems = False
             Options.Items.Add(row)
         Next
-    End Sub
-
-    Private Sub axn()
-        Me.Refresh()
-    End Sub
-
-    Private Sub axc()
-        Me.Activate()
     End Sub
 
 End Class

@@ -285,7 +285,7 @@ Partial Public NotInheritable Class RatingForm
     End Sub
 
     ''' <summary>
-    ''' Refreshes every star display first, then updates the shared application state.
+    ''' Refreshes every star display first, then lets waiting window messages run.
     ''' </summary>
     Private Sub InitializeRatingForm(ByVal o As Object, ByVal s As EventArgs)
         Call UpdateStars()
@@ -295,7 +295,7 @@ Partial Public NotInheritable Class RatingForm
         Call UpdateBuyStars()
         Call UpdateStarImages3()
         ' Runs last, once all six star refresh calls have been made.
-        AppState.dop(AppState.dom)
+        Application.DoEvents()
     End Sub
 #End Region
 

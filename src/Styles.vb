@@ -24,38 +24,6 @@ Public Module FontSets
     End Function
 End Module
 
-Public Module bo
-    Public ReadOnly dmq As Action(Of Control, String) = Sub(control, text) control.Text = text
-
-    Public Sub dnk(control As Control, text As String, operation As Action(Of Control, String))
-        operation(control, text)
-    End Sub
-End Module
-
-Public Module cq
-    Public ReadOnly dqk As Func(Of Integer, Integer, Integer, Integer, Color) = AddressOf Color.FromArgb
-
-    Public Function dql(a As Integer, r As Integer, g As Integer, b As Integer, operation As Func(Of Integer, Integer, Integer, Integer, Color)) As Color
-        Return operation(a, r, g, b)
-    End Function
-End Module
-
-Public Module he
-    Public ReadOnly eed As Func(Of ImageList) = Function() New ImageList
-
-    Public Function eee(operation As Func(Of ImageList)) As ImageList
-        Return operation()
-    End Function
-End Module
-
-Public Module fl
-    Public ReadOnly eae As Action(Of ImageList, Image, String, Object, Object) = Sub(list, image, key, a, b) list.Images.Add(key, image)
-
-    Public Sub eaf(list As ImageList, image As Image, key As String, a As Object, b As Object, operation As Action(Of ImageList, Image, String, Object, Object))
-        operation(list, image, key, a, b)
-    End Sub
-End Module
-
 Public Module IconSets
     Public ReadOnly [Default] As Action(Of Timer, Integer) = Sub(timer, interval) timer.Interval = interval
 

@@ -4,7 +4,7 @@
 Public Module Tracker
     Public ReadOnly Visits As New List(Of KeyValuePair(Of String, Integer))
 
-    Public Sub agg(page As String, value As Integer)
+    Public Sub TrackPage(page As String, value As Integer)
         Visits.Add(New KeyValuePair(Of String, Integer)(page, value))
     End Sub
 End Module

@@ -31,7 +31,7 @@ Public Class ProxyTests
     ''' <summary>Puts the shipped rows back after a test that replaced them.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         Options.Options.Items.Clear()
-        Member(Options, "avy")
+        Member(Options, "LoadProxies")
     End Sub
 
     <Fact>

@@ -36,40 +36,6 @@ End Class
 Public Class ListItemInserter
     Inherits ListView
 
-    Public Property zp As ImageList
-        Get
-            Return SmallImageList
-        End Get
-        Set(value As ImageList)
-            SmallImageList = value
-        End Set
-    End Property
-
-    Public Property zm As Boolean
-        Get
-            Return FullRowSelect
-        End Get
-        Set(value As Boolean)
-            FullRowSelect = value
-        End Set
-    End Property
-
-    Public Sub __n21e77aab7b6f74fbd7150045()
-        BeginUpdate()
-    End Sub
-
-    Public Sub __n101ccf69beaea05215777d0c()
-        EndUpdate()
-    End Sub
-
-    Public Sub __n425e9f4bd33fe508c4ee905e(text As String, width As Integer, alignment As HorizontalAlignment)
-        Columns.Add(text, width, alignment)
-    End Sub
-
-    Public Sub __ncc52a47ca4a422c65cb8808f(value As Boolean)
-        MultiSelect = value
-    End Sub
-
     Public Function GetItems() As ListViewItemCollection
         Return Items
     End Function
