@@ -5,9 +5,9 @@ Partial Public NotInheritable Class RatingForm
     ''' <summary>
     ''' Every hover handler assigns all five slots of its row, so the handler that runs last
     ''' fully decides how the row looks and no image is left over from an earlier handler. The
-    ''' hover-on handlers put star_s_gray2 on all five slots.
+    ''' MouseLeave handlers put star_s_gray2 on all five slots.
     ''' </summary>
-    Private Sub FirstRowHoverOnOne(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub GreyFfoxRowP(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
@@ -15,274 +15,274 @@ Partial Public NotInheritable Class RatingForm
         ButtonStyles.SetImage(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ' The flag is written only after all five Animating calls have returned. If one of
         ' them throws, the flag keeps its earlier value.
-        _firstRowLit = True
+        _ffoxRedrawP = True
     End Sub
 
     ''' <summary>
     ''' ApplyScore takes three integers. The click handlers differ only in the values they pass,
     ''' so the handler wired to a slot decides what is recorded for that slot.
     ''' </summary>
-    Private Sub FirstRowClickSlotA(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotP5_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 2, 5)
     End Sub
 
     ''' <summary>
-    ''' This hover-off handler puts star_s_over on all five first-row slots.
+    ''' This enter handler puts star_s_over on all five first-row slots.
     ''' </summary>
-    Private Sub FirstRowHoverOffOne(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotP5_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP5, My.Resources.star_s_over, ButtonStyles.Normal)
-        _firstRowLit = False
+        _ffoxRedrawP = False
     End Sub
 
-    Private Sub FirstRowHoverOnTwo(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxRowP_MouseLeave(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _firstRowLit = True
+        _ffoxRedrawP = True
     End Sub
 
-    Private Sub FirstRowClickSlotB(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA1_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 3, 1)
     End Sub
 
     ''' <summary>
-    ''' Hover-off handler number N shows star_s_over on the first N slots and star_s_gray2 on
+    ''' Enter handler number N shows star_s_over on the first N slots and star_s_gray2 on
     ''' the other 5 - N. Here N is 1, so A1 uses star_s_over and A2 to A5 use star_s_gray2.
     ''' </summary>
-    Private Sub SecondRowHoverOffOne(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA1_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag02 = False
+        _ffoxRedrawA = False
     End Sub
 
-    Private Sub SecondRowHoverOnOne(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA1_MouseLeave(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag02 = True
+        _ffoxRedrawA = True
     End Sub
 
     ''' <summary>
     ''' Across the second-row click handlers the first two arguments stay 1 and 3. The third
     ''' rises by one per slot, from 2 in SlotA to 5 in SlotD.
     ''' </summary>
-    Private Sub SecondRowClickSlotA(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA2_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 3, 2)
     End Sub
 
     ''' <summary>
     ''' N is 2 here, so A1 and A2 use star_s_over and A3 to A5 use star_s_gray2.
     ''' </summary>
-    Private Sub SecondRowHoverOffTwo(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA2_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag02 = False
+        _ffoxRedrawA = False
     End Sub
 
-    Private Sub SecondRowHoverOnTwo(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA2_MouseLeave(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag02 = True
+        _ffoxRedrawA = True
     End Sub
 
-    Private Sub SecondRowClickSlotB(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA3_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 3, 3)
     End Sub
 
     ''' <summary>
     ''' N is 3 here, so A1 to A3 use star_s_over and A4 and A5 use star_s_gray2.
     ''' </summary>
-    Private Sub SecondRowHoverOffThree(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA3_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag02 = False
+        _ffoxRedrawA = False
     End Sub
 
-    Private Sub SecondRowHoverOnThree(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA3_MouseLeave(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag02 = True
+        _ffoxRedrawA = True
     End Sub
 
-    Private Sub SecondRowClickSlotC(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA4_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 3, 4)
     End Sub
 
     ''' <summary>
     ''' N is 4 here, so only A5 keeps star_s_gray2.
     ''' </summary>
-    Private Sub SecondRowHoverOffFour(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA4_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag02 = False
+        _ffoxRedrawA = False
     End Sub
 
-    Private Sub SecondRowHoverOnFour(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA4_MouseLeave(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag02 = True
+        _ffoxRedrawA = True
     End Sub
 
-    Private Sub SecondRowClickSlotD(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA5_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 3, 5)
     End Sub
 
     ''' <summary>
-    ''' N is 5, so the whole row shows star_s_over, the same image set the first-row hover-off
+    ''' N is 5, so the whole row shows star_s_over, the same image set the first-row enter
     ''' handler applies.
     ''' </summary>
-    Private Sub SecondRowHoverOffFive(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA5_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_over, ButtonStyles.Normal)
-        _flag02 = False
+        _ffoxRedrawA = False
     End Sub
 
-    Private Sub SecondRowHoverOnFive(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotA5_MouseLeave(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotA1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag02 = True
+        _ffoxRedrawA = True
     End Sub
 
     ''' <summary>
     ''' The third-row click handlers pass 1 and 4 as the first two arguments. The third runs
     ''' from 1 in SlotA to 5 in SlotE.
     ''' </summary>
-    Private Sub ThirdRowClickSlotA(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotO1_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 4, 1)
     End Sub
 
     ''' <summary>
     ''' The third row follows the same N rule on FfoxSlotO1 to O5, and here N is 1.
     ''' </summary>
-    Private Sub ThirdRowHoverOffOne(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotO1_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag03 = False
+        _ffoxRedrawO = False
     End Sub
 
-    Private Sub ThirdRowHoverOnOne(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotO1_MouseLeave(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag03 = True
+        _ffoxRedrawO = True
     End Sub
 
-    Private Sub ThirdRowClickSlotB(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotO2_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 4, 2)
     End Sub
 
     ''' <summary>
     ''' N is 2, so O1 and O2 use star_s_over and O3 to O5 use star_s_gray2.
     ''' </summary>
-    Private Sub ThirdRowHoverOffTwo(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotO2_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag03 = False
+        _ffoxRedrawO = False
     End Sub
 
-    Private Sub ThirdRowHoverOnTwo(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotO2_MouseLeave(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag03 = True
+        _ffoxRedrawO = True
     End Sub
 
-    Private Sub ThirdRowClickSlotC(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotO3_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 4, 3)
     End Sub
 
     ''' <summary>
     ''' N is 3, so O1 to O3 use star_s_over and O4 and O5 use star_s_gray2.
     ''' </summary>
-    Private Sub ThirdRowHoverOffThree(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotO3_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag03 = False
+        _ffoxRedrawO = False
     End Sub
 
-    Private Sub ThirdRowHoverOnThree(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotO3_MouseLeave(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag03 = True
+        _ffoxRedrawO = True
     End Sub
 
-    Private Sub ThirdRowClickSlotD(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotO4_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 4, 4)
     End Sub
 
     ''' <summary>
     ''' N is 4, so O1 to O4 use star_s_over and O5 uses star_s_gray2.
     ''' </summary>
-    Private Sub ThirdRowHoverOffFour(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotO4_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag03 = False
+        _ffoxRedrawO = False
     End Sub
 
-    Private Sub ThirdRowHoverOnFour(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotO4_MouseLeave(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotO1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag03 = True
+        _ffoxRedrawO = True
     End Sub
 
-    Private Sub ThirdRowClickSlotE(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotO5_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 4, 5)
     End Sub
 
@@ -290,137 +290,137 @@ Partial Public NotInheritable Class RatingForm
 
 #Region "image animation - top rows"
     ''' <summary>
-    ''' The top row (FfoxSlotT1 to T5) stores category 1, slot 1. Its hover-off handler N lights
-    ''' the first N stars; TopRowHoverOn greys the row and raises _flag04.
+    ''' The top row (FfoxSlotT1 to T5) stores category 1, slot 1. Its enter handler N lights
+    ''' the first N stars; FfoxRowT_MouseLeave greys the row and raises _ffoxRedrawT.
     ''' </summary>
-    Private Sub TopRowClickSlotA(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotT1_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 1, 1)
     End Sub
 
-    Private Sub TopRowHoverOffOne(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotT1_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag04 = False
+        _ffoxRedrawT = False
     End Sub
 
-    Private Sub TopRowClickSlotB(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotT2_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 1, 2)
     End Sub
 
-    Private Sub TopRowHoverOffTwo(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotT2_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag04 = False
+        _ffoxRedrawT = False
     End Sub
 
-    Private Sub TopRowClickSlotC(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotT3_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 1, 3)
     End Sub
 
-    Private Sub TopRowHoverOffThree(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotT3_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag04 = False
+        _ffoxRedrawT = False
     End Sub
 
-    Private Sub TopRowClickSlotD(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotT4_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 1, 4)
     End Sub
 
-    Private Sub TopRowHoverOffFour(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotT4_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag04 = False
+        _ffoxRedrawT = False
     End Sub
 
-    Private Sub TopRowClickSlotE(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotT5_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 1, 5)
     End Sub
 
-    Private Sub TopRowHoverOffFive(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotT5_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT5, My.Resources.star_s_over, ButtonStyles.Normal)
-        _flag04 = False
+        _ffoxRedrawT = False
     End Sub
 
-    Private Sub TopRowHoverOn(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxRowT_MouseLeave(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag04 = True
+        _ffoxRedrawT = True
     End Sub
 
     ''' <summary>
     ''' Stars 1 to 4 of the first row (FfoxSlotP1 to P4) store category 1, slot 2; star 5 is
-    ''' FirstRowClickSlotA and FirstRowHoverOffOne.
+    ''' FfoxSlotP5_Click and FfoxSlotP5_MouseEnter.
     ''' </summary>
-    Private Sub FirstRowClickStarOne(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotP1_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 2, 1)
     End Sub
 
-    Private Sub FirstRowHoverOffStarOne(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotP1_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _firstRowLit = False
+        _ffoxRedrawP = False
     End Sub
 
-    Private Sub FirstRowClickStarTwo(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotP2_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 2, 2)
     End Sub
 
-    Private Sub FirstRowHoverOffStarTwo(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotP2_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _firstRowLit = False
+        _ffoxRedrawP = False
     End Sub
 
-    Private Sub FirstRowClickStarThree(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotP3_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 2, 3)
     End Sub
 
-    Private Sub FirstRowHoverOffStarThree(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotP3_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _firstRowLit = False
+        _ffoxRedrawP = False
     End Sub
 
-    Private Sub FirstRowClickStarFour(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotP4_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 2, 4)
     End Sub
 
-    Private Sub FirstRowHoverOffStarFour(ByVal o As Object, ByVal s As EventArgs)
+    Private Sub FfoxSlotP4_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
         ButtonStyles.SetImage(FfoxSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP3, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP4, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(FfoxSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _firstRowLit = False
+        _ffoxRedrawP = False
     End Sub
 
 #End Region

@@ -2,117 +2,117 @@ Partial Public NotInheritable Class RatingForm
     Inherits Form
 
     ''' <summary>
-    ''' Stores one star rating and refreshes that category's label. is_Number picks the category (1
-    ''' to 6) and is_Type picks the slot (1 to 4). Slots 1 to 3 feed the category average; slot 4 is
+    ''' Stores one star rating and refreshes that category's label. category picks the category (1
+    ''' to 6) and slot picks the slot (1 to 4). Slots 1 to 3 feed the category average; slot 4 is
     ''' kept apart and never enters it.
     ''' </summary>
-    Private Sub ApplyScore(ByVal is_Number As Integer, ByVal is_Type As Integer, ByVal is_rating As Integer)
+    Private Sub ApplyScore(ByVal category As Integer, ByVal slot As Integer, ByVal rating As Integer)
 
 
         ' Any exception ends the method quietly. A value already stored before the failure stays
         ' stored, even if the average or the label was not updated.
         Try
-            ' An is_Number outside 1 to 6 matches no case and changes nothing.
-            Select Case is_Number
+            ' A category outside 1 to 6 matches no case and changes nothing.
+            Select Case category
                 Case 1
-                    ' An is_Type outside 1 to 4 stores nothing, but the average, colour and tag
+                    ' A slot outside 1 to 4 stores nothing, but the average, colour and tag
                     ' below are still recomputed.
-                    Select Case is_Type
+                    Select Case slot
                         Case 1
-                            ' The fields are not numbered in slot order. In category 1, slot 1 is
-                            ' _counter05 and the average is _counter04. The other categories
-                            ' follow the same shifted pattern.
-                            _counter05 = is_rating
+                            ' Slots 1 to 4 are the T, P, A and O rows. In category 1, slot 1 is
+                            ' _ffoxScoreT and the average is _ffoxAverage. The other categories
+                            ' follow the same pattern.
+                            _ffoxScoreT = rating
                         Case 2
-                            _counter01 = is_rating
+                            _ffoxScoreP = rating
                         Case 3
-                            _counter02 = is_rating
+                            _ffoxScoreA = rating
                         Case 4
-                            _counter03 = is_rating
+                            _ffoxScoreO = rating
                     End Select
                     ' "/" on Integers gives a Double here, so the average is rounded rather than
                     ' truncated. For example, 4 + 5 + 5 = 14, and 14 / 3 = 4.67, which rounds to
                     ' 5. Slots not yet rated still hold 0, so a single 5 gives 5 / 3 = 1.67, which
                     ' rounds to 2. An Integer sum over 3 never lands on .5, so Math.Round's
                     ' round-half-to-even rule never comes into play.
-                    _counter04 = CInt(Math.Round((_counter05 + _counter01 + _counter02) / 3))
+                    _ffoxAverage = CInt(Math.Round((_ffoxScoreT + _ffoxScoreP + _ffoxScoreA) / 3))
                     ' The label is recoloured only after the average is stored, so it reflects the
                     ' current rating.
                     ShadowStyles.SetLabelColor(LinkLabel2, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
                     ' The tag is set on every call, including the first rating of the category.
                     LinkLabel2.Tag = StartupHelper.DecodeString("z")
                 Case 2
-                    Select Case is_Type
+                    Select Case slot
                         Case 1
-                            _counter15 = is_rating
+                            _ieScoreT = rating
                         Case 2
-                            _counter11 = is_rating
+                            _ieScoreP = rating
                         Case 3
-                            _counter12 = is_rating
+                            _ieScoreA = rating
                         Case 4
-                            _counter13 = is_rating
+                            _ieScoreO = rating
                     End Select
-                    _counter14 = CInt(Math.Round((_counter15 + _counter11 + _counter12) / 3))
+                    _ieAverage = CInt(Math.Round((_ieScoreT + _ieScoreP + _ieScoreA) / 3))
                     ShadowStyles.SetLabelColor(LinkLabel3, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
                     LinkLabel3.Tag = StartupHelper.DecodeString("z")
                 Case 3
-                    Select Case is_Type
+                    Select Case slot
                         Case 1
-                            _counter10 = is_rating
+                            _operaScoreT = rating
                         Case 2
-                            _counter06 = is_rating
+                            _operaScoreP = rating
                         Case 3
-                            _counter07 = is_rating
+                            _operaScoreA = rating
                         Case 4
-                            _counter08 = is_rating
+                            _operaScoreO = rating
                     End Select
-                    _counter09 = CInt(Math.Round((_counter10 + _counter06 + _counter07) / 3))
+                    _operaAverage = CInt(Math.Round((_operaScoreT + _operaScoreP + _operaScoreA) / 3))
                     ShadowStyles.SetLabelColor(LinkLabel4, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
                     LinkLabel4.Tag = StartupHelper.DecodeString("z")
                 Case 4
-                    Select Case is_Type
+                    Select Case slot
                         Case 1
-                            _counter20 = is_rating
+                            _torchScoreT = rating
                         Case 2
-                            _counter16 = is_rating
+                            _torchScoreP = rating
                         Case 3
-                            _counter17 = is_rating
+                            _torchScoreA = rating
                         Case 4
-                            _counter18 = is_rating
+                            _torchScoreO = rating
                     End Select
-                    _counter19 = CInt(Math.Round((_counter20 + _counter16 + _counter17) / 3))
+                    _torchAverage = CInt(Math.Round((_torchScoreT + _torchScoreP + _torchScoreA) / 3))
                     ShadowStyles.SetLabelColor(LinkLabel5, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
                     LinkLabel5.Tag = StartupHelper.DecodeString("z")
-                ' In category 5, slot 1 is _contactRatingLevel and slot 4 is _buyRatingLevel. Only
-                ' slots 1 to 3 are averaged into _counter24.
+                ' In category 5, slot 1 is _maxthonScoreT and slot 4 is _maxthonScoreO. Only
+                ' slots 1 to 3 are averaged into _maxthonAverage.
                 Case 5
-                    Select Case is_Type
+                    Select Case slot
                         Case 1
-                            _contactRatingLevel = is_rating
+                            _maxthonScoreT = rating
                         Case 2
-                            _counter21 = is_rating
+                            _maxthonScoreP = rating
                         Case 3
-                            _counter22 = is_rating
+                            _maxthonScoreA = rating
                         Case 4
-                            _buyRatingLevel = is_rating
+                            _maxthonScoreO = rating
                     End Select
-                    _counter24 = CInt(Math.Round((_contactRatingLevel + _counter21 + _counter22) / 3))
+                    _maxthonAverage = CInt(Math.Round((_maxthonScoreT + _maxthonScoreP + _maxthonScoreA) / 3))
                     ShadowStyles.SetLabelColor(LinkLabel6, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
                     LinkLabel6.Tag = StartupHelper.DecodeString("z")
-                ' In category 6, _bonusRating fills slot 3 and counts toward the average in
-                ' _counter29. _categoryFourScore is the separate slot 4 value.
+                ' In category 6, _chromeScoreA fills slot 3 and counts toward the average in
+                ' _chromeAverage. _chromeScoreO is the separate slot 4 value.
                 Case 6
-                    Select Case is_Type
+                    Select Case slot
                         Case 1
-                            _categoryOneScore = is_rating
+                            _chromeScoreT = rating
                         Case 2
-                            _categoryTwoScore = is_rating
+                            _chromeScoreP = rating
                         Case 3
-                            _bonusRating = is_rating
+                            _chromeScoreA = rating
                         Case 4
-                            _categoryFourScore = is_rating
+                            _chromeScoreO = rating
                     End Select
-                    _counter29 = CInt(Math.Round((_categoryOneScore + _categoryTwoScore + _bonusRating) / 3))
+                    _chromeAverage = CInt(Math.Round((_chromeScoreT + _chromeScoreP + _chromeScoreA) / 3))
                     ShadowStyles.SetLabelColor(LinkLabel7, FontSets.GetHighlightColor(FontSets.ColorGetter), ShadowStyles.ColorSetter)
                     LinkLabel7.Tag = StartupHelper.DecodeString("z")
             End Select
@@ -126,185 +126,185 @@ Partial Public NotInheritable Class RatingForm
     ''' Star one of the first row sets category 3, slot 1, to 1. Stars two to five set the same slot
     ''' to 2 to 5.
     ''' </summary>
-    Private Sub SelectScoreOne(s As Object, e As EventArgs)
+    Private Sub OperaSlotT1_Click(s As Object, e As EventArgs)
 
         ApplyScore(3, 1, 1)
 
     End Sub
     ''' <summary>
-    ''' On leave, the first row shows the star under the pointer and every star before it as "over",
+    ''' On enter, the first row shows the star under the pointer and every star before it as "over",
     ''' and the rest as gray. This handler lights one star; the star-five handler lights all five.
     ''' </summary>
-    Private Sub OnStarOneMouseLeave(s As Object, e As EventArgs)
+    Private Sub OperaSlotT1_MouseEnter(s As Object, e As EventArgs)
 
         ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag08 = False
+        _operaRedrawT = False
 
     End Sub
     ''' <summary>
-    ''' On enter, every star in the first row is reset to gray before the flag is raised. This is
+    ''' On leave, every star in the first row is reset to gray before the flag is raised. This is
     ''' the same for all five stars.
     ''' </summary>
-    Private Sub OnStarOneMouseEnter(s As Object, e As EventArgs)
+    Private Sub OperaSlotT1_MouseLeave(s As Object, e As EventArgs)
 
         ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag08 = True
+        _operaRedrawT = True
 
     End Sub
-    Private Sub SelectScoreTwo(s As Object, e As EventArgs)
+    Private Sub OperaSlotT2_Click(s As Object, e As EventArgs)
 
         ApplyScore(3, 1, 2)
 
     End Sub
-    Private Sub OnStarTwoMouseLeave(s As Object, e As EventArgs)
+    Private Sub OperaSlotT2_MouseEnter(s As Object, e As EventArgs)
 
         ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag08 = False
+        _operaRedrawT = False
 
     End Sub
-    Private Sub OnStarTwoMouseEnter(s As Object, e As EventArgs)
+    Private Sub OperaSlotT2_MouseLeave(s As Object, e As EventArgs)
 
         ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag08 = True
+        _operaRedrawT = True
 
     End Sub
-    Private Sub SelectScoreThree(s As Object, e As EventArgs)
+    Private Sub OperaSlotT3_Click(s As Object, e As EventArgs)
 
         ApplyScore(3, 1, 3)
 
     End Sub
-    Private Sub OnStarThreeMouseLeave(s As Object, e As EventArgs)
+    Private Sub OperaSlotT3_MouseEnter(s As Object, e As EventArgs)
 
         ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag08 = False
+        _operaRedrawT = False
 
     End Sub
-    Private Sub OnStarThreeMouseEnter(s As Object, e As EventArgs)
+    Private Sub OperaSlotT3_MouseLeave(s As Object, e As EventArgs)
 
         ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag08 = True
+        _operaRedrawT = True
 
     End Sub
-    Private Sub SelectScoreFour(s As Object, e As EventArgs)
+    Private Sub OperaSlotT4_Click(s As Object, e As EventArgs)
 
         ApplyScore(3, 1, 4)
 
     End Sub
-    Private Sub OnStarFourMouseLeave(s As Object, e As EventArgs)
+    Private Sub OperaSlotT4_MouseEnter(s As Object, e As EventArgs)
 
         ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag08 = False
+        _operaRedrawT = False
 
     End Sub
-    Private Sub OnStarFourMouseEnter(s As Object, e As EventArgs)
+    Private Sub OperaSlotT4_MouseLeave(s As Object, e As EventArgs)
 
         ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag08 = True
+        _operaRedrawT = True
 
     End Sub
-    Private Sub SelectScoreFive(s As Object, e As EventArgs)
+    Private Sub OperaSlotT5_Click(s As Object, e As EventArgs)
 
         ApplyScore(3, 1, 5)
 
     End Sub
-    Private Sub OnStarFiveMouseLeave(s As Object, e As EventArgs)
+    Private Sub OperaSlotT5_MouseEnter(s As Object, e As EventArgs)
 
         ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_over, ButtonStyles.Normal)
-        _flag08 = False
+        _operaRedrawT = False
 
     End Sub
-    Private Sub OnStarFiveMouseEnter(s As Object, e As EventArgs)
+    Private Sub OperaSlotT5_MouseLeave(s As Object, e As EventArgs)
 
         ButtonStyles.SetImage(OperaSlotT1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotT5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag08 = True
+        _operaRedrawT = True
 
     End Sub
     ''' <summary>
     ''' Star six starts the second row and writes category 3, slot 2. Its rating counts from 1
     ''' again, not from 6.
     ''' </summary>
-    Private Sub SelectScoreSix(s As Object, e As EventArgs)
+    Private Sub OperaSlotP1_Click(s As Object, e As EventArgs)
 
         ApplyScore(3, 2, 1)
 
     End Sub
     ''' <summary>
-    ''' The second row uses its own five images and _flag05, so it never alters the first row's
-    ''' stars.
+    ''' The second row uses its own five images and _operaRedrawP, so it never alters the first
+    ''' row's stars.
     ''' </summary>
-    Private Sub OnStarSixMouseLeave(s As Object, e As EventArgs)
+    Private Sub OperaSlotP1_MouseEnter(s As Object, e As EventArgs)
 
         ButtonStyles.SetImage(OperaSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag05 = False
+        _operaRedrawP = False
 
     End Sub
-    Private Sub OnStarSixMouseEnter(s As Object, e As EventArgs)
+    Private Sub OperaSlotP1_MouseLeave(s As Object, e As EventArgs)
 
         ButtonStyles.SetImage(OperaSlotP1, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotP2, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag05 = True
+        _operaRedrawP = True
 
     End Sub
-    Private Sub SelectScoreSeven(s As Object, e As EventArgs)
+    Private Sub OperaSlotP2_Click(s As Object, e As EventArgs)
 
         ApplyScore(3, 2, 2)
 
     End Sub
-    Private Sub OnStarSevenMouseLeave(s As Object, e As EventArgs)
+    Private Sub OperaSlotP2_MouseEnter(s As Object, e As EventArgs)
 
         ButtonStyles.SetImage(OperaSlotP1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotP2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotP3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotP4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         ButtonStyles.SetImage(OperaSlotP5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _flag05 = False
+        _operaRedrawP = False
 
     End Sub
 End Class
