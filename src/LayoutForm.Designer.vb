@@ -103,7 +103,7 @@ Partial Public NotInheritable Class LayoutForm
     Public Shared SharedState As Object
     Private _pendingState As Object
     Private _retryCount As Integer
-    Private _retryCount2 As Integer
+    Private _pendingPhase As Integer
     Public Shared UpdatesDisabled As Boolean
     Private _cachedSettings As Object
     Private _cachedRules As Object
@@ -131,7 +131,7 @@ Partial Public NotInheritable Class LayoutForm
     Private _isRecording As Boolean
     Private _animationStep As Integer
     Private _animationPhase As Integer
-    Private _isFading As Boolean
+    Private _tickInProgress As Boolean
     Private _fadeStep As Integer
     Public Shared ShowTips As Boolean
     Public Shared RefreshInterval As Integer

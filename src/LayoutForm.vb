@@ -11,9 +11,9 @@ Partial Public NotInheritable Class LayoutForm
     Private Sub ExpandPanels()
         Try
             ' A call made while the previous one has not finished is skipped entirely, not queued.
-            If Not _isFading Then
+            If Not _tickInProgress Then
 
-                _isFading = True
+                _tickInProgress = True
 
                 ' Suspending all three controls lets the header move and the content resize be
                 ' laid out once per tick, not once per property change.
@@ -79,11 +79,11 @@ Partial Public NotInheritable Class LayoutForm
                             App.HostCore.Header.ShowCollapsed()
                             Settings.IsFirstRun = True
 
-                            ' A non-zero _retryCount2 is applied once the collapse finishes, then
+                            ' A non-zero _pendingPhase is applied once the collapse finishes, then
                             ' cleared so a later run does not apply it again.
-                            If _retryCount2 <> 0 Then
-                                ApplyRetry(_retryCount2, 0)
-                                _retryCount2 = 0
+                            If _pendingPhase <> 0 Then
+                                StartAnimation(_pendingPhase, 0)
+                                _pendingPhase = 0
                             End If
 
                         Else
@@ -165,7 +165,7 @@ Partial Public NotInheritable Class LayoutForm
                 App.HostCore.Content.ResumeLayout()
                 App.HostCore.Header.ResumeLayout()
                 Me.ResumeLayout()
-                _isFading = False
+                _tickInProgress = False
 
             End If
 
@@ -183,9 +183,9 @@ Partial Public NotInheritable Class LayoutForm
     ''' </summary>
     Private Sub CollapsePanels()
         Try
-            If Not _isFading Then
+            If Not _tickInProgress Then
 
-                _isFading = True
+                _tickInProgress = True
 
                 Me.SuspendLayout()
                 App.HostCore.Content.SuspendLayout()
@@ -245,9 +245,9 @@ Partial Public NotInheritable Class LayoutForm
                             App.HostCore.Header.ShowCollapsed()
                             Settings.IsFirstRun = True
 
-                            If _retryCount2 <> 0 Then
-                                ApplyRetry(_retryCount2, 0)
-                                _retryCount2 = 0
+                            If _pendingPhase <> 0 Then
+                                StartAnimation(_pendingPhase, 0)
+                                _pendingPhase = 0
                             End If
 
                         Else
@@ -329,7 +329,7 @@ Partial Public NotInheritable Class LayoutForm
                 App.HostCore.Content.ResumeLayout()
                 App.HostCore.Header.ResumeLayout()
                 Me.ResumeLayout()
-                _isFading = False
+                _tickInProgress = False
 
             End If
 
@@ -358,7 +358,7 @@ Partial Public NotInheritable Class LayoutForm
     ''' A click on the header expands the content when it is collapsed and collapses it otherwise.
     ''' </summary>
     Private Sub Header_Click(ByVal sender As Object, ByVal e As EventArgs)
-        ApplyRetry(If(_animationStep = 0, 2, 1), _animationStep)
+        StartAnimation(If(_animationStep = 0, 2, 1), _animationStep)
     End Sub
 
     Private Sub TopBarAnimator_Tick(ByVal sender As Object, ByVal e As EventArgs)
@@ -403,7 +403,7 @@ Partial Public NotInheritable Class LayoutForm
     ''' Starts a top-bar animation run in the given phase (1 collapses, 2 expands) from the given
     ''' step, at the animator's starting interval.
     ''' </summary>
-    Private Sub ApplyRetry(ByVal phase As Integer, ByVal stepValue As Integer)
+    Private Sub StartAnimation(ByVal phase As Integer, ByVal stepValue As Integer)
         _animationPhase = phase
         _animationStep = stepValue
         IconSets.SetInterval(TopBarAnimator, TopBarInterval, IconSets.Default)
