@@ -10,7 +10,7 @@ Partial Public NotInheritable Class MessageDialogForm
     Friend WithEvents FooterLabel As InfoLabel
     Friend WithEvents DetailLabel As InfoLabel
     Friend WithEvents SubtitleLabel As InfoLabel
-    Friend WithEvents BackgroundPicture As StarPictureBox
+    Friend WithEvents ClosePicture As StarPictureBox
     Friend WithEvents MessageLabel As InfoLabel
     Friend WithEvents ExtraButton As ActionButton
     Friend WithEvents OkButton As ActionButton
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class MessageDialogForm
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.TitleLabel = New InfoLabel()
-        Me.BackgroundPicture = New StarPictureBox()
+        Me.ClosePicture = New StarPictureBox()
         Me.OkButton = New ActionButton()
         Me.ExtraButton = New ActionButton()
         Me.CancelButton = New ActionButton()
@@ -59,11 +59,11 @@ Partial Public NotInheritable Class MessageDialogForm
         Me.TitleLabel.Location = New System.Drawing.Point(12, 12)
         Me.TitleLabel.Text = "About"
         '
-        'BackgroundPicture
+        'ClosePicture
         '
-        Me.BackgroundPicture.Image = My.Resources.close_n
-        Me.BackgroundPicture.Location = New System.Drawing.Point(272, 8)
-        Me.BackgroundPicture.Size = New System.Drawing.Size(16, 16)
+        Me.ClosePicture.Image = My.Resources.close_n
+        Me.ClosePicture.Location = New System.Drawing.Point(272, 8)
+        Me.ClosePicture.Size = New System.Drawing.Size(16, 16)
         '
         'OkButton
         '
@@ -87,7 +87,7 @@ Partial Public NotInheritable Class MessageDialogForm
         '
         Me.ClientSize = New System.Drawing.Size(296, 100)
         Me.Controls.Add(Me.TitleLabel)
-        Me.Controls.Add(Me.BackgroundPicture)
+        Me.Controls.Add(Me.ClosePicture)
         Me.Controls.Add(Me.OkButton)
         Me.Controls.Add(Me.ExtraButton)
         Me.Controls.Add(Me.CancelButton)
@@ -99,9 +99,9 @@ Partial Public NotInheritable Class MessageDialogForm
         AddHandler Me.ExtraButton.Click, Sub(sender, e) Me.ExtraButton_close_Handler(sender)
         AddHandler Me.CancelButton.Click, AddressOf Me.CancelButton_Click
         AddHandler Me.CancelButton.Click, AddressOf Me.CancelButton_close_Handler
-        AddHandler Me.BackgroundPicture.Click, AddressOf Me.BackgroundPicture_Click
-        AddHandler Me.BackgroundPicture.Click, Sub(sender, e) Me.About_Close_Handler(sender)
-        AddHandler Me.BackgroundPicture.DoubleClick, AddressOf Me.BackgroundPicture_DoubleClick
+        AddHandler Me.ClosePicture.Click, AddressOf Me.ClosePicture_Click
+        AddHandler Me.ClosePicture.Click, Sub(sender, e) Me.About_Close_Handler(sender)
+        AddHandler Me.ClosePicture.DoubleClick, AddressOf Me.ClosePicture_DoubleClick
         AddHandler Me.MouseUp, AddressOf Me.Form_About_MouseUp
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -4,22 +4,22 @@ Partial Public NotInheritable Class MessageDialogForm
     ''' <summary>
     ''' True while dragging. Only a left-button release clears it.
     ''' </summary>
-    Private Move_ As Boolean
+    Private IsDragging As Boolean
 
     ''' <summary>
     ''' A click shows close_o. A double-click puts back close_n.
     ''' </summary>
-    Private Sub BackgroundPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        BackgroundPicture.Image = My.Resources.close_o
+    Private Sub ClosePicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ClosePicture.Image = My.Resources.close_o
     End Sub
 
-    Private Sub BackgroundPicture_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        BackgroundPicture.Image = My.Resources.close_n
+    Private Sub ClosePicture_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ClosePicture.Image = My.Resources.close_n
     End Sub
 
     Private Sub Form_About_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
-            Move_ = False
+            IsDragging = False
         End If
     End Sub
 

@@ -10,7 +10,7 @@ Partial Class ReportForm
     Friend WithEvents LabelTwentySix As InfoLabel
     Friend WithEvents LabelTwentyFive As InfoLabel
     Friend WithEvents LabelTwentyFour As InfoLabel
-    Friend WithEvents PictureOne As StarPictureBox
+    Friend WithEvents ClosePicture As StarPictureBox
     Friend WithEvents NumberLabel As InfoLabel
     Friend WithEvents TitleLabel As InfoLabel
     Friend WithEvents ActionLinkLabel As HyperlinkLabel
@@ -20,7 +20,7 @@ Partial Class ReportForm
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.TitleLabel = New InfoLabel()
-        Me.PictureOne = New StarPictureBox()
+        Me.ClosePicture = New StarPictureBox()
         Me.ScanProgress = New ProgressMeter()
         Me.ActionLinkLabel = New HyperlinkLabel()
         Me.SuspendLayout()
@@ -31,11 +31,11 @@ Partial Class ReportForm
         Me.TitleLabel.Location = New System.Drawing.Point(12, 12)
         Me.TitleLabel.Text = "Ping"
         '
-        'PictureOne
+        'ClosePicture
         '
-        Me.PictureOne.Image = My.Resources.close_n
-        Me.PictureOne.Location = New System.Drawing.Point(292, 8)
-        Me.PictureOne.Size = New System.Drawing.Size(16, 16)
+        Me.ClosePicture.Image = My.Resources.close_n
+        Me.ClosePicture.Location = New System.Drawing.Point(292, 8)
+        Me.ClosePicture.Size = New System.Drawing.Size(16, 16)
         '
         'ScanProgress
         '
@@ -52,7 +52,7 @@ Partial Class ReportForm
         '
         Me.ClientSize = New System.Drawing.Size(320, 92)
         Me.Controls.Add(Me.TitleLabel)
-        Me.Controls.Add(Me.PictureOne)
+        Me.Controls.Add(Me.ClosePicture)
         Me.Controls.Add(Me.ScanProgress)
         Me.Controls.Add(Me.ActionLinkLabel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None

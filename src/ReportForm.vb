@@ -15,16 +15,16 @@ Partial Public NotInheritable Class ReportForm
     End Sub
 
 
-    Private Sub PictureOne_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PictureOne.Click
+    Private Sub ClosePicture_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClosePicture.Click
         stopRequested = True
     End Sub
 
-    Private Sub PictureOne_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles PictureOne.MouseEnter
-        PictureOne.Image = My.Resources.close_o
+    Private Sub ClosePicture_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles ClosePicture.MouseEnter
+        ClosePicture.Image = My.Resources.close_o
     End Sub
 
-    Private Sub PictureOne_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles PictureOne.MouseLeave
-        PictureOne.Image = My.Resources.close_n
+    Private Sub ClosePicture_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles ClosePicture.MouseLeave
+        ClosePicture.Image = My.Resources.close_n
     End Sub
 
     Private Sub ReportForm_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
@@ -52,46 +52,46 @@ Partial Public NotInheritable Class ReportForm
                 Try
                     If stopRequested Then Exit For
 
-                    info = item.SubItems(4).Text.ToString
+                    info = item.SubItems(4).Text
                     item.SubItems(3).Text = ""
                     item.SubItems(3).ForeColor = Color.Gray
 
                     pendingItem = New ListViewItem
-                    pendingItem.Text = item.Text.ToString
-                    pendingItem.SubItems.Add(item.SubItems(1).Text.ToString)
-                    pendingItem.SubItems.Add(item.SubItems(2).Text.ToString)
+                    pendingItem.Text = item.Text
+                    pendingItem.SubItems.Add(item.SubItems(1).Text)
+                    pendingItem.SubItems.Add(item.SubItems(2).Text)
                     pendingItem.SubItems.Add("")
-                    pendingItem.SubItems.Add(item.SubItems(4).Text.ToString)
-                    pendingItem.SubItems.Add(item.SubItems(5).Text.ToString)
+                    pendingItem.SubItems.Add(item.SubItems(4).Text)
+                    pendingItem.SubItems.Add(item.SubItems(5).Text)
                     pendingItem.SubItems(3).ForeColor = Color.Gray
                     App.HostCore.ProgressForm.Options.SetItem(item.Index, pendingItem)
                     Application.DoEvents()
 
                     resultItem = New ListViewItem
-                    resultItem.Text = item.Text.ToString
-                    resultItem.SubItems.Add(item.SubItems(1).Text.ToString)
-                    resultItem.SubItems.Add(item.SubItems(2).Text.ToString)
+                    resultItem.Text = item.Text
+                    resultItem.SubItems.Add(item.SubItems(1).Text)
+                    resultItem.SubItems.Add(item.SubItems(2).Text)
                     Try
-                        latency = Settings.GetPing(item.SubItems(1).Text.ToString).ToString()
+                        latency = Settings.GetPing(item.SubItems(1).Text)
                         If latency = StartupHelper.DecodeString(ChrW(0)) Then
-                            resultItem.SubItems.Add(latency.ToString)
+                            resultItem.SubItems.Add(latency)
                             resultItem.SubItems(3).ForeColor = Color.Black
                         ElseIf CDbl(latency) < 300 Then
-                            resultItem.SubItems.Add(latency.ToString & StartupHelper.DecodeString(ChrW(31) & "RL"))
+                            resultItem.SubItems.Add(latency & StartupHelper.DecodeString(ChrW(31) & "RL"))
                             resultItem.SubItems(3).ForeColor = Color.Green
                         ElseIf CDbl(latency) < 500 Then
-                            resultItem.SubItems.Add(latency.ToString & StartupHelper.DecodeString(ChrW(31) & "RL"))
+                            resultItem.SubItems.Add(latency & StartupHelper.DecodeString(ChrW(31) & "RL"))
                             resultItem.SubItems(3).ForeColor = Color.Orange
                         Else
-                            resultItem.SubItems.Add(latency.ToString & StartupHelper.DecodeString(ChrW(31) & "RL"))
+                            resultItem.SubItems.Add(latency & StartupHelper.DecodeString(ChrW(31) & "RL"))
                             resultItem.SubItems(3).ForeColor = Color.Red
                         End If
                     Catch ex As Exception
                         resultItem.SubItems.Add(StartupHelper.DecodeString(ChrW(0)))
                         resultItem.SubItems(3).ForeColor = Color.Black
                     End Try
-                    resultItem.SubItems.Add(item.SubItems(4).Text.ToString)
-                    resultItem.SubItems.Add(item.SubItems(5).Text.ToString)
+                    resultItem.SubItems.Add(item.SubItems(4).Text)
+                    resultItem.SubItems.Add(item.SubItems(5).Text)
                     App.HostCore.ProgressForm.Options.SetItem(item.Index, resultItem)
 
                     doneCount = doneCount + 1
