@@ -39,7 +39,7 @@ Partial Public NotInheritable Class ProgressForm
     Friend WithEvents LinkLabel4 As ___zalroto.HyperlinkLabel
     Friend WithEvents FolderProtectionPanel As ___zalroto.Panel
     Friend WithEvents ProxiesPanel As ___zalroto.Panel
-    Friend WithEvents Options As ___zalroto.ListItemInserter
+    Friend WithEvents ProxyList As ___zalroto.ListItemInserter
     Friend WithEvents Panel4 As ___zalroto.Panel
     Friend WithEvents Panel6 As ___zalroto.Panel
     Friend WithEvents LinkLabel12 As ___zalroto.HyperlinkLabel
@@ -112,7 +112,7 @@ Partial Public NotInheritable Class ProgressForm
     Friend WithEvents Label57 As ___zalroto.InfoLabel
     Friend WithEvents Panel20 As ___zalroto.Panel
     Friend WithEvents LinkLabel14 As ___zalroto.HyperlinkLabel
-    Friend WithEvents Picture22 As ___zalroto.StarPictureBox
+    Friend WithEvents LoaderPicture As ___zalroto.StarPictureBox
     ''' <summary>
     ''' A Windows Forms timer raises Tick on the UI thread through the message loop. Its handler can
     ''' therefore update controls directly, but ticks stop while that thread is blocked.
@@ -140,11 +140,11 @@ Partial Public NotInheritable Class ProgressForm
         Me.GeneralPanel = New ___zalroto.Panel()
         Me.Label23 = New ___zalroto.InfoLabel()
         Me.ProxiesPanel = New ___zalroto.Panel()
-        Me.Options = New ___zalroto.ListItemInserter()
-        Me.LLabel14 = New ___zalroto.HyperlinkLabel()
+        Me.ProxyList = New ___zalroto.ListItemInserter()
+        Me.PingLink = New ___zalroto.HyperlinkLabel()
         Me.AccessProtectionPanel = New ___zalroto.Panel()
         Me.FolderProtectionPanel = New ___zalroto.Panel()
-        Me.Picture22 = New ___zalroto.StarPictureBox()
+        Me.LoaderPicture = New ___zalroto.StarPictureBox()
         Me.AnimateSmallLoader = New System.Windows.Forms.Timer(Me._components)
         Me.GeneralPanel.SuspendLayout()
         Me.ProxiesPanel.SuspendLayout()
@@ -162,21 +162,21 @@ Partial Public NotInheritable Class ProgressForm
         '
         'ProxiesPanel
         '
-        Me.ProxiesPanel.Controls.Add(Me.Options)
-        Me.ProxiesPanel.Controls.Add(Me.LLabel14)
+        Me.ProxiesPanel.Controls.Add(Me.ProxyList)
+        Me.ProxiesPanel.Controls.Add(Me.PingLink)
         Me.ProxiesPanel.Dock = System.Windows.Forms.DockStyle.Fill
         '
-        'Options
+        'ProxyList
         '
-        Me.Options.Location = New System.Drawing.Point(12, 12)
-        Me.Options.Size = New System.Drawing.Size(600, 240)
-        Me.Options.View = System.Windows.Forms.View.Details
+        Me.ProxyList.Location = New System.Drawing.Point(12, 12)
+        Me.ProxyList.Size = New System.Drawing.Size(600, 240)
+        Me.ProxyList.View = System.Windows.Forms.View.Details
         '
-        'LLabel14
+        'PingLink
         '
-        Me.LLabel14.AutoSize = True
-        Me.LLabel14.Location = New System.Drawing.Point(12, 262)
-        Me.LLabel14.Text = "Ping"
+        Me.PingLink.AutoSize = True
+        Me.PingLink.Location = New System.Drawing.Point(12, 262)
+        Me.PingLink.Text = "Ping"
         '
         'AccessProtectionPanel
         '
@@ -186,16 +186,16 @@ Partial Public NotInheritable Class ProgressForm
         '
         Me.FolderProtectionPanel.Dock = System.Windows.Forms.DockStyle.Fill
         '
-        'Picture22
+        'LoaderPicture
         '
-        Me.Picture22.Image = My.Resources.PlaceholderBitmap
-        Me.Picture22.Location = New System.Drawing.Point(600, 262)
-        Me.Picture22.Size = New System.Drawing.Size(16, 16)
+        Me.LoaderPicture.Image = My.Resources.PlaceholderBitmap
+        Me.LoaderPicture.Location = New System.Drawing.Point(600, 262)
+        Me.LoaderPicture.Size = New System.Drawing.Size(16, 16)
         '
         'ProgressForm
         '
         Me.ClientSize = New System.Drawing.Size(624, 290)
-        Me.Controls.Add(Me.Picture22)
+        Me.Controls.Add(Me.LoaderPicture)
         Me.Controls.Add(Me.GeneralPanel)
         Me.Controls.Add(Me.ProxiesPanel)
         Me.Controls.Add(Me.AccessProtectionPanel)
@@ -205,7 +205,7 @@ Partial Public NotInheritable Class ProgressForm
         Me.Text = "Options"
         AddHandler Me.Load, AddressOf Me.InitializeLayout
         AddHandler Me.FormClosing, AddressOf Me.ProgressForm_FormClosing
-        AddHandler Me.LLabel14.LinkClicked, AddressOf Me.LLabel14_LinkClicked
+        AddHandler Me.PingLink.LinkClicked, AddressOf Me.PingLink_LinkClicked
         Me.GeneralPanel.ResumeLayout(False)
         Me.GeneralPanel.PerformLayout()
         Me.ProxiesPanel.ResumeLayout(False)

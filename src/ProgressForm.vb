@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class ProgressForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents LLabel14 As HyperlinkLabel
+    Friend WithEvents PingLink As HyperlinkLabel
 
     Public Sub ActivateAfterLoad()
         IsLoaded = True
@@ -47,30 +47,30 @@ Partial Public NotInheritable Class ProgressForm
         Me.EnableDoubleBuffering(Me)
         Try
             ShowLoader(False)
-            Picture22.Visible = False
+            LoaderPicture.Visible = False
             FolderProtectionPanel.Visible = False
             ProxiesPanel.Visible = False
             AccessProtectionPanel.Visible = False
             GeneralPanel.Visible = True
-            Options.BeginUpdate()
-            Options.SmallImageList = New ImageList
-            Options.SmallImageList.Images.Add(StartupHelper.DecodeString("XMPJO"), My.Resources.PlaceholderBitmap)
-            Options.SmallImageList.Images.Add(StartupHelper.DecodeString("^SZMK"), My.Resources.liststate_alert)
-            Options.SmallImageList.Images.Add(StartupHelper.DecodeString("\MPLL"), My.Resources.liststate_cross)
-            Options.SmallImageList.Images.Add(StartupHelper.DecodeString("[PQZ"), My.Resources.liststate_done)
-            Options.FullRowSelect = True
-            Options.Columns.Add(StartupHelper.DecodeString(""), 30, HorizontalAlignment.Center)
-            Options.Columns.Add(StartupHelper.DecodeString("q^RZ"), 140, HorizontalAlignment.Left)
-            Options.Columns.Add(StartupHelper.DecodeString("vo" & ChrW(31) & "~[[MZLL"), 205, HorizontalAlignment.Left)
-            Options.Columns.Add(StartupHelper.DecodeString("oPMK"), 50, HorizontalAlignment.Left)
-            Options.Columns.Add(StartupHelper.DecodeString("mZLOPQLZ"), 170, HorizontalAlignment.Left)
-            Options.MultiSelect = False
+            ProxyList.BeginUpdate()
+            ProxyList.SmallImageList = New ImageList
+            ProxyList.SmallImageList.Images.Add(StartupHelper.DecodeString("XMPJO"), My.Resources.PlaceholderBitmap)
+            ProxyList.SmallImageList.Images.Add(StartupHelper.DecodeString("^SZMK"), My.Resources.liststate_alert)
+            ProxyList.SmallImageList.Images.Add(StartupHelper.DecodeString("\MPLL"), My.Resources.liststate_cross)
+            ProxyList.SmallImageList.Images.Add(StartupHelper.DecodeString("[PQZ"), My.Resources.liststate_done)
+            ProxyList.FullRowSelect = True
+            ProxyList.Columns.Add(StartupHelper.DecodeString(""), 30, HorizontalAlignment.Center)
+            ProxyList.Columns.Add(StartupHelper.DecodeString("q^RZ"), 140, HorizontalAlignment.Left)
+            ProxyList.Columns.Add(StartupHelper.DecodeString("vo" & ChrW(31) & "~[[MZLL"), 205, HorizontalAlignment.Left)
+            ProxyList.Columns.Add(StartupHelper.DecodeString("oPMK"), 50, HorizontalAlignment.Left)
+            ProxyList.Columns.Add(StartupHelper.DecodeString("mZLOPQLZ"), 170, HorizontalAlignment.Left)
+            ProxyList.MultiSelect = False
             LoadProxies()
             ProxiesPanel.Visible = False
             Me.Show()
             Me.Refresh()
             Me.Activate()
-            Options.EndUpdate()
+            ProxyList.EndUpdate()
             ApplyTheme()
         Catch ex As Exception
         End Try
@@ -97,7 +97,7 @@ Partial Public NotInheritable Class ProgressForm
         End If
     End Sub
 
-    Private Sub LLabel14_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
+    Private Sub PingLink_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
         ReportForm.Show()
         ReportForm.PopulateResults()
     End Sub
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class ProgressForm
     End Sub
 
     Private Sub ShowLoader(ByVal visible As Boolean)
-        Picture22.Visible = visible
+        LoaderPicture.Visible = visible
     End Sub
 
     ''' <summary>
@@ -133,7 +133,7 @@ Partial Public NotInheritable Class ProgressForm
                 row.SubItems.Add(If(i < fields.Length, fields(i).Trim(), ""))
             Next
             row.UseItemStyleForSubItems = False
-            Options.Items.Add(row)
+            ProxyList.Items.Add(row)
         Next
     End Sub
 

@@ -46,7 +46,7 @@ Partial Public NotInheritable Class ReportForm
             ScanProgress.Value = 0
             doneCount = 0
 
-            items = App.HostCore.ProgressForm.Options.GetItems()
+            items = App.HostCore.ProgressForm.ProxyList.GetItems()
             For Each item In items
                 Application.DoEvents()
                 Try
@@ -64,7 +64,7 @@ Partial Public NotInheritable Class ReportForm
                     pendingItem.SubItems.Add(item.SubItems(4).Text)
                     pendingItem.SubItems.Add(item.SubItems(5).Text)
                     pendingItem.SubItems(3).ForeColor = Color.Gray
-                    App.HostCore.ProgressForm.Options.SetItem(item.Index, pendingItem)
+                    App.HostCore.ProgressForm.ProxyList.SetItem(item.Index, pendingItem)
                     Application.DoEvents()
 
                     resultItem = New ListViewItem
@@ -92,7 +92,7 @@ Partial Public NotInheritable Class ReportForm
                     End Try
                     resultItem.SubItems.Add(item.SubItems(4).Text)
                     resultItem.SubItems.Add(item.SubItems(5).Text)
-                    App.HostCore.ProgressForm.Options.SetItem(item.Index, resultItem)
+                    App.HostCore.ProgressForm.ProxyList.SetItem(item.Index, resultItem)
 
                     doneCount = doneCount + 1
                     ScanProgress.Value = CInt(Math.Round(100 / items.Count * doneCount))

@@ -11,11 +11,11 @@ Public Class ProxyTests
     End Sub
 
     Private Shared Sub SetRows(ParamArray hosts As String())
-        Options.Options.Items.Clear()
+        Options.ProxyList.Items.Clear()
         For Each host As String In hosts
             Dim row As New ListViewItem(New String() {"", host, host, "", "", ""})
             row.UseItemStyleForSubItems = False
-            Options.Options.Items.Add(row)
+            Options.ProxyList.Items.Add(row)
         Next
     End Sub
 
@@ -24,13 +24,13 @@ Public Class ProxyTests
         Dim report As ReportForm = Global.___zalroto.My.MyProject.Forms.ReportForm
         ' Posted now, the step runs at the run's first DoEvents, before the first row is pinged.
         If stepDuringRun IsNot Nothing Then Options.BeginInvoke(stepDuringRun, report)
-        Raise(Options.LLabel14, "LinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
+        Raise(Options.PingLink, "LinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
         Return report
     End Function
 
     ''' <summary>Puts the shipped rows back after a test that replaced them.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        Options.Options.Items.Clear()
+        Options.ProxyList.Items.Clear()
         Member(Options, "LoadProxies")
     End Sub
 
@@ -41,8 +41,8 @@ Public Class ProxyTests
         Assert.True(Options.ProxiesPanel.Visible)
         Assert.False(Options.GeneralPanel.Visible)
         Dim lines = IO.File.ReadAllLines(IO.Path.Combine(Settings.ProgramFilesPath, "proxies.txt"))
-        Assert.Equal(lines.Length, Options.Options.Items.Count)
-        Assert.Equal("localhost", Options.Options.Items(0).SubItems(1).Text)
+        Assert.Equal(lines.Length, Options.ProxyList.Items.Count)
+        Assert.Equal("localhost", Options.ProxyList.Items(0).SubItems(1).Text)
         Options.Close()
         Assert.False(Options.Visible)
         Assert.False(Options.IsDisposed)
@@ -54,10 +54,10 @@ Public Class ProxyTests
         OpenProxies()
         SetRows("localhost", "no-such-host.invalid")
         Dim report = RunPing()
-        Dim time = Options.Options.Items(0).SubItems(3)
+        Dim time = Options.ProxyList.Items(0).SubItems(3)
         Assert.EndsWith(ChrW(31) & "RL", time.Text)
         Assert.Equal(Color.Green, time.ForeColor)
-        Dim noReply = Options.Options.Items(1).SubItems(3)
+        Dim noReply = Options.ProxyList.Items(1).SubItems(3)
         Assert.Equal(ChrW(0).ToString(), noReply.Text)
         Assert.Equal(Color.Black, noReply.ForeColor)
         Assert.Equal(100, report.ScanProgress.Value)
@@ -69,7 +69,7 @@ Public Class ProxyTests
         OpenProxies()
         SetRows("localhost", "localhost", "localhost", "localhost", "localhost", "localhost")
         Dim report = RunPing(Sub(r) Raise(r.ActionLinkLabel, "LinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)))
-        Assert.Equal("", Options.Options.Items(5).SubItems(3).Text)
+        Assert.Equal("", Options.ProxyList.Items(5).SubItems(3).Text)
         Assert.True(report.IsDisposed)
     End Sub
 
@@ -83,7 +83,7 @@ Public Class ProxyTests
                                  closedWhileRunning = r.IsDisposed OrElse Not r.Visible
                              End Sub)
         Assert.False(closedWhileRunning)
-        Assert.Equal("", Options.Options.Items(5).SubItems(3).Text)
+        Assert.Equal("", Options.ProxyList.Items(5).SubItems(3).Text)
         Assert.True(report.IsDisposed)
     End Sub
 
