@@ -12,7 +12,7 @@ Partial Public NotInheritable Class RatingForm
         Call ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _chromeRedrawA = True : Return
+        _chromeRedrawA = True
     End Sub
 
     Private Sub ChromeSlotA3_Click(ByVal o As Object, ByVal s As EventArgs)
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class RatingForm
         Call ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _chromeRedrawA = True : Return
+        _chromeRedrawA = True
     End Sub
 
     Private Sub ChromeSlotA4_Click(ByVal o As Object, ByVal s As EventArgs)
@@ -79,7 +79,7 @@ Partial Public NotInheritable Class RatingForm
         Call ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _chromeRedrawA = True : Return
+        _chromeRedrawA = True
     End Sub
 
     Private Sub ChromeSlotA5_Click(ByVal o As Object, ByVal s As EventArgs)
@@ -111,7 +111,7 @@ Partial Public NotInheritable Class RatingForm
         Call ButtonStyles.SetImage(ChromeSlotA3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotA4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotA5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _chromeRedrawA = True : Return
+        _chromeRedrawA = True
     End Sub
 
     Private Sub ChromeSlotO1_Click(ByVal o As Object, ByVal s As EventArgs)
@@ -147,7 +147,7 @@ Partial Public NotInheritable Class RatingForm
         Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _chromeRedrawO = True : Return
+        _chromeRedrawO = True
     End Sub
 
     Private Sub ChromeSlotO2_Click(ByVal o As Object, ByVal s As EventArgs)
@@ -180,7 +180,7 @@ Partial Public NotInheritable Class RatingForm
         Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _chromeRedrawO = True : Return
+        _chromeRedrawO = True
     End Sub
 
     Private Sub ChromeSlotO3_Click(ByVal o As Object, ByVal s As EventArgs)
@@ -213,7 +213,7 @@ Partial Public NotInheritable Class RatingForm
         Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _chromeRedrawO = True : Return
+        _chromeRedrawO = True
     End Sub
 
     Private Sub ChromeSlotO4_Click(ByVal o As Object, ByVal s As EventArgs)
@@ -246,7 +246,7 @@ Partial Public NotInheritable Class RatingForm
         Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _chromeRedrawO = True : Return
+        _chromeRedrawO = True
     End Sub
 
     Private Sub ChromeSlotO5_Click(ByVal o As Object, ByVal s As EventArgs)
@@ -279,7 +279,7 @@ Partial Public NotInheritable Class RatingForm
         Call ButtonStyles.SetImage(ChromeSlotO3, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotO4, My.Resources.star_s_gray2, ButtonStyles.Normal)
         Call ButtonStyles.SetImage(ChromeSlotO5, My.Resources.star_s_gray2, ButtonStyles.Normal)
-        _chromeRedrawO = True : Return
+        _chromeRedrawO = True
     End Sub
 
     ''' <summary>
