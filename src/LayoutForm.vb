@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class LayoutForm
     Inherits Form
 
-#Region "Initialization"
+#Region "Top-bar animation"
 
     ''' <summary>
     ''' Advances the panel animation by one tick. Phase 1 counts _animationStep down to 0, raising

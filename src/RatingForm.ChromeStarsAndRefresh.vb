@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class RatingForm
     Inherits System.Windows.Forms.Form
 
-#Region "Windows 10 settings - star picture box mouseovers"
+#Region "ChromeSlotA3 star"
 
     ''' <summary>
     ''' Leaving greys all five stars, whatever score the row showed.
@@ -37,7 +37,7 @@ Partial Public NotInheritable Class RatingForm
 
 #End Region
 
-#Region "Windows 10 settings - star 2 picture box mouseovers"
+#Region "ChromeSlotA4 star"
     ''' <summary>
     ''' This greys the whole ChromeSlotA row, the same as ChromeSlotA2_MouseLeave.
     ''' </summary>
@@ -69,7 +69,7 @@ Partial Public NotInheritable Class RatingForm
 
 #End Region
 
-#Region "Windows 10 settings - star 3 picture box mouseovers"
+#Region "ChromeSlotA5 star"
     ''' <summary>
     ''' This greys the whole ChromeSlotA row, the same as ChromeSlotA2_MouseLeave.
     ''' </summary>
@@ -101,7 +101,7 @@ Partial Public NotInheritable Class RatingForm
 
 #End Region
 
-#Region "Windows 10 settings - star 4 picture box mouseovers"
+#Region "ChromeSlotO1 star"
     ''' <summary>
     ''' This handler greys the ChromeSlotA row and sets _chromeRedrawA.
     ''' </summary>
@@ -135,7 +135,7 @@ Partial Public NotInheritable Class RatingForm
 
 #End Region
 
-#Region "Windows 10 settings - star delicatedata mouseovers"
+#Region "ChromeSlotO2 star"
 
     ''' <summary>
     ''' This is the same reset as ChromeSlotA2_MouseLeave, applied to the ChromeSlotO row and
@@ -169,7 +169,7 @@ Partial Public NotInheritable Class RatingForm
 
 #End Region
 
-#Region "Windows 10 settings - star location mouseovers"
+#Region "ChromeSlotO3 star"
 
     ''' <summary>
     ''' This greys the whole ChromeSlotO row, the same as ChromeSlotO1_MouseLeave.
@@ -202,7 +202,7 @@ Partial Public NotInheritable Class RatingForm
 
 #End Region
 
-#Region "Windows 10 settings - star terms mouseovers"
+#Region "ChromeSlotO4 star"
 
     ''' <summary>
     ''' This greys the whole ChromeSlotO row, the same as ChromeSlotO1_MouseLeave.
@@ -235,7 +235,7 @@ Partial Public NotInheritable Class RatingForm
 
 #End Region
 
-#Region "Windows 10 settings - star aboutme mouseovers"
+#Region "ChromeSlotO5 star"
 
     ''' <summary>
     ''' This greys the whole ChromeSlotO row, the same as ChromeSlotO1_MouseLeave.
@@ -268,7 +268,7 @@ Partial Public NotInheritable Class RatingForm
 
 #End Region
 
-#Region "Windows 10 settings - star 4 mouseovers"
+#Region "Row greying and refresh"
 
     ''' <summary>
     ''' This greys the whole ChromeSlotO row, the same as ChromeSlotO1_MouseLeave.
