@@ -75,7 +75,7 @@ Partial Public NotInheritable Class RatingForm
 
     ''' <summary>
     ''' Across the second-row click handlers the first two arguments stay 1 and 3. The third
-    ''' rises by one per slot, from 2 in SlotA to 5 in SlotD.
+    ''' rises by one per slot, from 2 in FfoxSlotA2_Click to 5 in FfoxSlotA5_Click.
     ''' </summary>
     Private Sub FfoxSlotA2_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 3, 2)
@@ -180,7 +180,7 @@ Partial Public NotInheritable Class RatingForm
 
     ''' <summary>
     ''' The third-row click handlers pass 1 and 4 as the first two arguments. The third runs
-    ''' from 1 in SlotA to 5 in SlotE.
+    ''' from 1 in FfoxSlotO1_Click to 5 in FfoxSlotO5_Click.
     ''' </summary>
     Private Sub FfoxSlotO1_Click(ByVal o As Object, ByVal s As EventArgs)
         ApplyScore(1, 4, 1)

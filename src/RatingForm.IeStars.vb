@@ -158,8 +158,8 @@ Partial Public NotInheritable Class RatingForm
 
     Private Sub IeSlotA3_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
 
-        ' With N = 3, FirstName, Country and Street light, and Email and Address stay gray. This
-        ' matches the score of 3 passed by IeSlotA3_Click.
+        ' With N = 3, IeSlotA1, IeSlotA2 and IeSlotA3 light, and IeSlotA4 and IeSlotA5 stay gray.
+        ' This matches the score of 3 passed by IeSlotA3_Click.
         ButtonStyles.SetImage(IeSlotA1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(IeSlotA2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(IeSlotA3, My.Resources.star_s_over, ButtonStyles.Normal)
@@ -310,8 +310,8 @@ Partial Public NotInheritable Class RatingForm
 
     Private Sub IeSlotO3_MouseEnter(ByVal o As Object, ByVal s As EventArgs)
 
-        ' With N = 3, Fax, JobTitle and Company light, and Password and MiddleName stay gray. This
-        ' matches the score of 3 from IeSlotO3_Click.
+        ' With N = 3, IeSlotO1, IeSlotO2 and IeSlotO3 light, and IeSlotO4 and IeSlotO5 stay gray.
+        ' This matches the score of 3 from IeSlotO3_Click.
         ButtonStyles.SetImage(IeSlotO1, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(IeSlotO2, My.Resources.star_s_over, ButtonStyles.Normal)
         ButtonStyles.SetImage(IeSlotO3, My.Resources.star_s_over, ButtonStyles.Normal)
